@@ -1,0 +1,8 @@
+Public Module CompilationFlags
+
+  ''' <summary>
+  ''' Const value is inlined into callers; changing it requires recompiling them.
+  ''' </summary>
+  Public Const EnableCurrentDirectoryWrapper As Boolean = True
+
+End Module
