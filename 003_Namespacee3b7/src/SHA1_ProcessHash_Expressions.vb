@@ -870,6 +870,11 @@ Public Class SHA1_ProcessHash_Expressions
         Return False
     End Function
 
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+        ' Only the typed overload above is supported. Calling this one always throws.
+        Throw New Global.System.NotSupportedException
+    End Function
+
     <CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>
     <ComponentModel.Browsable(False)>
     <ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Never)>

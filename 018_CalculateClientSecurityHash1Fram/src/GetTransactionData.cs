@@ -2,7 +2,6 @@ using System;
 using System.Activities;
 using System.Activities.Expressions;
 using System.Activities.Statements;
-using System.Activities.Validation;
 using System.Activities.XamlIntegration;
 using System.Collections.Generic;
 using System.Data;
@@ -15,7 +14,6 @@ using System.Xml;
 using System.Xml.Serialization;
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Excel.Activities;
 namespace Calculate_Client_Security_Hash1.Framework
 {
     /// <summary>
@@ -26,32 +24,9 @@ namespace Calculate_Client_Security_Hash1.Framework
     [System.ComponentModel.CategoryAttribute("Calculate Client Security Hash1.Framework")]
     public class GetTransactionData : System.Activities.Activity
     {
-        /// <summary>
-        /// 1-based position in in_WIList. Values past the end yield no item, and 0 or below makes
-        /// the lookup throw.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
-        [System.ComponentModel.DescriptionAttribute("Sequential counter of transaction items.")]
-        public System.Activities.InArgument<System.Int32> in_TransactionNumber
-        {
-            get;
-            set;
-        }
-
-        [System.ComponentModel.CategoryAttribute("Input")]
-        [System.ComponentModel.DescriptionAttribute("Dictionary structure to store configuration data of the process (settings, constants and assets).")]
-        public System.Activities.InArgument<System.Collections.Generic.Dictionary<System.String, System.Object>> in_Config
-        {
-            get;
-            set;
-        }
-
-        /// <summary>
-        /// Nothing once the counter passes the end of in_WIList. That null is the signal to stop.
-        /// </summary>
         [System.ComponentModel.CategoryAttribute("Output")]
-        [System.ComponentModel.DescriptionAttribute("Transaction item to be processed.")]
-        public System.Activities.OutArgument<System.Data.DataRow> out_TransactionItem
+        [System.ComponentModel.DescriptionAttribute("Allow the optional addition of information about the transaction item.")]
+        public System.Activities.OutArgument<System.String> out_TransactionField2
         {
             get;
             set;
@@ -60,14 +35,6 @@ namespace Calculate_Client_Security_Hash1.Framework
         [System.ComponentModel.CategoryAttribute("Output")]
         [System.ComponentModel.DescriptionAttribute("Allow the optional addition of information about the transaction item.")]
         public System.Activities.OutArgument<System.String> out_TransactionField1
-        {
-            get;
-            set;
-        }
-
-        [System.ComponentModel.CategoryAttribute("Output")]
-        [System.ComponentModel.DescriptionAttribute("Allow the optional addition of information about the transaction item.")]
-        public System.Activities.OutArgument<System.String> out_TransactionField2
         {
             get;
             set;
@@ -102,6 +69,37 @@ namespace Calculate_Client_Security_Hash1.Framework
             set;
         }
         
+        /// <summary>
+        /// Nothing once the counter passes the end of in_WIList. That null is the signal to stop.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Output")]
+        [System.ComponentModel.DescriptionAttribute("Transaction item to be processed.")]
+        public System.Activities.OutArgument<System.Data.DataRow> out_TransactionItem
+        {
+            get;
+            set;
+        }
+
+        /// <summary>
+        /// 1-based position in in_WIList. Values past the end yield no item, and 0 or below makes
+        /// the lookup throw.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input")]
+        [System.ComponentModel.DescriptionAttribute("Sequential counter of transaction items.")]
+        public System.Activities.InArgument<System.Int32> in_TransactionNumber
+        {
+            get;
+            set;
+        }
+
+        [System.ComponentModel.CategoryAttribute("Input")]
+        [System.ComponentModel.DescriptionAttribute("Dictionary structure to store configuration data of the process (settings, constants and assets).")]
+        public System.Activities.InArgument<System.Collections.Generic.Dictionary<System.String, System.Object>> in_Config
+        {
+            get;
+            set;
+        }
+
         // Initialize the activity.
         public GetTransactionData() : 
                 base()
@@ -212,7 +210,7 @@ namespace Calculate_Client_Security_Hash1.Framework
             // The VB expression strings built in GetImplementation are evaluated through this
             // compiled root, GetTransactionData_Expressions, so their text has to stay in step
             // with that class.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Calculate_Client_Security_Hash1.Framework.Namespace_0c3e.GetTransactionData_Expressions(this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_0c3e.GetTransactionData_Expressions(this));
         }
 
         /// <summary>

@@ -603,8 +603,7 @@ Partial Public Class Main_Expressions
         Public Sub New(ByVal locations As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal activityContext As System.Activities.ActivityContext, ByVal computelocationsOffset As Boolean)
             MyBase.New(locations, activityContext, false)
             If computelocationsOffset Then
-                ' Relies on the shared expectedLocationsCount. Nothing in this class sets it, so
-                ' it stays 0 here and the offset equals locations.Count.
+                ' Relies on the shared expectedLocationsCount, which Validate below sets to 18.
                 Me.SetLocationsOffset((locations.Count - Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext10_ForReadOnly.expectedLocationsCount))
             End If
         End Sub
@@ -638,6 +637,150 @@ Partial Public Class Main_Expressions
             Me.locationsOffset = locationsOffsetValue
             MyBase.SetLocationsOffset(Me.locationsOffset)
         End Sub
+        
+        Friend Function __Expr53GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of System.Exception)) = Function() Exception
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr53Get() As System.Exception
+            Return Exception
+        End Function
+        
+        Public Function ValueType___Expr53Get() As System.Exception
+            Me.GetValueTypeValues
+            Return Me.__Expr53Get
+        End Function
+        
+        Friend Function __Expr55GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() TransactionField2
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr55Get() As String
+            Return TransactionField2
+        End Function
+        
+        Public Function ValueType___Expr55Get() As String
+            Me.GetValueTypeValues
+            Return Me.__Expr55Get
+        End Function
+        
+        Friend Function __Expr56GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() TransactionField1
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr56Get() As String
+            Return TransactionField1
+        End Function
+        
+        Public Function ValueType___Expr56Get() As String
+            Me.GetValueTypeValues
+            Return Me.__Expr56Get
+        End Function
+        
+        Friend Function __Expr58GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of System.Exception)) = Function() SystemException
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr58Get() As System.Exception
+            Return SystemException
+        End Function
+        
+        Public Function ValueType___Expr58Get() As System.Exception
+            Me.GetValueTypeValues
+            Return Me.__Expr58Get
+        End Function
+        
+        Friend Function __Expr60GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of System.Collections.Generic.Dictionary(Of String, Object))) = Function() Config
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr60Get() As System.Collections.Generic.Dictionary(Of String, Object)
+            Return Config
+        End Function
+        
+        Public Function ValueType___Expr60Get() As System.Collections.Generic.Dictionary(Of String, Object)
+            Me.GetValueTypeValues
+            Return Me.__Expr60Get
+        End Function
+        
+        Friend Function __Expr61GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of System.Data.DataRow)) = Function() Nothing
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr61Get() As System.Data.DataRow
+            Return Nothing
+        End Function
+        
+        Public Function ValueType___Expr61Get() As System.Data.DataRow
+            Me.GetValueTypeValues
+            Return Me.__Expr61Get
+        End Function
+        
+        Friend Function __Expr63GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Function() TransactionID
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr63Get() As String
+            Return TransactionID
+        End Function
+        
+        Public Function ValueType___Expr63Get() As String
+            Me.GetValueTypeValues
+            Return Me.__Expr63Get
+        End Function
+        
+        Friend Function __Expr64GetTree() As System.Linq.Expressions.Expression
+            Dim expression As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.BusinessRuleException)) = Function() Nothing
+            Return Me.RewriteExpressionTree(expression)
+        End Function
+        
+        <System.Diagnostics.DebuggerHiddenAttribute()>  _
+        Public Function __Expr64Get() As UiPath.Core.BusinessRuleException
+            Return Nothing
+        End Function
+        
+        Public Function ValueType___Expr64Get() As UiPath.Core.BusinessRuleException
+            Me.GetValueTypeValues
+            Return Me.__Expr64Get
+        End Function
+        
+        ''' <summary>
+        ''' Same slot check as TypedDataContext10.Validate, continued on the read-only chain.
+        ''' </summary>
+        Public Shared Overloads Function Validate(ByVal locationReferences As System.Collections.Generic.IList(Of System.Activities.LocationReference), ByVal validateLocationCount As Boolean, ByVal offset As Integer)As Boolean
+            If ((validateLocationCount  _
+                        AndAlso  _
+                        (locationReferences.Count < 18))  _
+                        = false) Then
+                If validateLocationCount Then
+                    offset = (locationReferences.Count - 18)
+                End If
+                Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext10_ForReadOnly.expectedLocationsCount = 18
+                If ((locationReferences(offset + 17).Name <> "Exception")  _
+                            OrElse  _
+                            Not (locationReferences(offset + 17).Type Is GetType(System.Exception))) Then
+                    Return false
+                Else
+                    Return Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext6_ForReadOnly.Validate(locationReferences, false, offset)
+                End If
+            Else
+                Return false
+            End If
+        End Function
         
     End Class
     

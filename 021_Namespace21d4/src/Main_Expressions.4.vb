@@ -57,9 +57,9 @@ Partial Public Class Main_Expressions
         ''' TransactionNumber holds the current value before the message is built.
         ''' </summary>
         Public Function ValueType___Expr15Get() As Object
-            ' Calls the load on the TypedDataContext4_ForReadOnly level explicitly, the level this
-            ' class inherits from.
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext4_ForReadOnly).GetValueTypeValues
+            ' This class has no load of its own, so the call reaches the TypedDataContext4_ForReadOnly
+            ' level it inherits from.
+            Me.GetValueTypeValues
             Return Me.__Expr15Get
         End Function
         
@@ -78,7 +78,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr16Get() As System.Data.DataRow
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext4_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr16Get
         End Function
         
@@ -175,7 +175,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr23Get() As UiPath.Core.BusinessRuleException
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr23Get
         End Function
         
@@ -189,9 +189,9 @@ Partial Public Class Main_Expressions
         ''' SetValueTypeValues, it would not be part of the write-back.
         ''' </summary>
         Public Sub ValueType___Expr23Set(ByVal value As UiPath.Core.BusinessRuleException)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Me.__Expr23Set(value)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).SetValueTypeValues
+            Me.SetValueTypeValues
         End Sub
         
         Friend Function __Expr31GetTree() As System.Linq.Expressions.Expression
@@ -209,7 +209,7 @@ Partial Public Class Main_Expressions
         ''' Load first, so the field holds the current retry count before it is returned.
         ''' </summary>
         Public Function ValueType___Expr31Get() As Integer
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr31Get
         End Function
         
@@ -223,9 +223,9 @@ Partial Public Class Main_Expressions
         ''' field, so without the write-back the new count would stay in this object.
         ''' </summary>
         Public Sub ValueType___Expr31Set(ByVal value As Integer)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Me.__Expr31Set(value)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).SetValueTypeValues
+            Me.SetValueTypeValues
         End Sub
         
         Friend Function __Expr33GetTree() As System.Linq.Expressions.Expression
@@ -240,7 +240,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr33Get() As Integer
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr33Get
         End Function
         
@@ -253,9 +253,9 @@ Partial Public Class Main_Expressions
         ''' Same order as ValueType___Expr31Set, here for the consecutive system exception count.
         ''' </summary>
         Public Sub ValueType___Expr33Set(ByVal value As Integer)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Me.__Expr33Set(value)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).SetValueTypeValues
+            Me.SetValueTypeValues
         End Sub
         
         Friend Function __Expr36GetTree() As System.Linq.Expressions.Expression
@@ -270,7 +270,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr36Get() As Integer
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr36Get
         End Function
         
@@ -284,9 +284,9 @@ Partial Public Class Main_Expressions
         ''' the log line built in __Expr15Get.
         ''' </summary>
         Public Sub ValueType___Expr36Set(ByVal value As Integer)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).GetValueTypeValues
+            Me.GetValueTypeValues
             Me.__Expr36Set(value)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2).SetValueTypeValues
+            Me.SetValueTypeValues
         End Sub
         
         ''' <summary>
@@ -366,7 +366,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr22Get() As UiPath.Core.BusinessRuleException
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr22Get
         End Function
         
@@ -387,7 +387,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr24Get() As Integer
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr24Get
         End Function
         
@@ -403,7 +403,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr25Get() As UiPath.Core.Browser
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr25Get
         End Function
         
@@ -419,7 +419,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr26Get() As UiPath.Core.Browser
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr26Get
         End Function
         
@@ -437,7 +437,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr27Get() As System.Collections.Generic.Dictionary(Of String, Object)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr27Get
         End Function
         
@@ -453,7 +453,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr28Get() As System.Data.DataRow
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr28Get
         End Function
         
@@ -469,7 +469,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr29Get() As String
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr29Get
         End Function
         
@@ -485,7 +485,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr30Get() As String
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr30Get
         End Function
         
@@ -503,7 +503,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr32Get() As System.Exception
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr32Get
         End Function
         
@@ -521,7 +521,7 @@ Partial Public Class Main_Expressions
         End Function
         
         Public Function ValueType___Expr34Get() As System.Collections.Generic.Dictionary(Of String, Object)
-            CType(Me,Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext2_ForReadOnly).GetValueTypeValues
+            Me.GetValueTypeValues
             Return Me.__Expr34Get
         End Function
     End Class

@@ -15,18 +15,12 @@ using System.Xml;
 
 using UiPath.Core;
 using UiPath.Core.Activities;
-using UiPath.Orchestrator.Client.Models;
 
-using UiPath.Excel;
-using UiPath.Excel.Activities;
-using UiPath.System.Activities;
 using UiPath.UIAutomationNext.API.Contracts;
 using UiPath.UIAutomationNext.API.Models;
 using UiPath.UIAutomationNext.Enums;
-using UiPath.UiAutomation.Activities;
 
 using Microsoft.VisualBasic;
-using Version = UiPath.Core.Activities.Storage.Version;
 namespace Calculate_Client_Security_Hash1.Framework
 { 
 	/// <summary>

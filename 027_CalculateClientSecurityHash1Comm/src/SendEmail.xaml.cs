@@ -7,7 +7,6 @@ namespace Calculate_Client_Security_Hash1.Common
     using System.Xml.Serialization;
     using System.Activities;
     using System.Activities.Expressions;
-    using System.Activities.Validation;
     using System.Activities.XamlIntegration;
     using Microsoft.VisualBasic.Activities;
     using System.Net.Mail;
@@ -22,13 +21,13 @@ namespace Calculate_Client_Security_Hash1.Common
     public class SendEmail : System.Activities.Activity
     {
         [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<string> in_MailTo { get; set; }
-
-        [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<string> in_MailBody { get; set; }
 
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<string> in_MailSubject { get; set; }
+
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<string> in_MailTo { get; set; }
 
         public SendEmail()
         {
@@ -106,7 +105,7 @@ namespace Calculate_Client_Security_Hash1.Common
             this.Implementation = GetImplementation;
             // Links the implementation's expressions to a compiled expression root, so the
             // expression texts below must stay in step with what that root provides.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_b9c0.SendEmail_Expressions(this));
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_dbfb.SendEmail_Expressions(this));
         }
 
         private System.Activities.Activity GetImplementation()

@@ -274,6 +274,11 @@ Public Class InitAllApplications_Expressions
         expressionId = -1
         Return false
     End Function
+
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+        ' Only the typed overload above is supported. Calling this one always throws.
+        Throw New Global.System.NotSupportedException
+    End Function
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow","6.0.0.0"),  _
      System.ComponentModel.BrowsableAttribute(false),  _

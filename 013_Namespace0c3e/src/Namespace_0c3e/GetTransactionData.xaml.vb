@@ -278,6 +278,11 @@ Partial Public Class GetTransactionData_Expressions
 
     End Function
 
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+        ' Only the typed overload above is supported. Calling this one always throws.
+        Throw New Global.System.NotSupportedException
+    End Function
+
     <System.CodeDom.Compiler.GeneratedCodeAttribute("UiPath.Workflow", "6.0.0.0")>  _
     <System.ComponentModel.BrowsableAttribute(false)>  _
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)>  _
@@ -874,6 +879,14 @@ Partial Public Class GetTransactionData_Expressions
         Public Function ValueType___Expr0Get() As Object
             Me.GetValueTypeValues
             Return Me.__Expr0Get
+        End Function
+
+        Friend Function __Expr1GetTree() As  _
+                System.Linq.Expressions.Expression
+
+            Dim expressionTree As System.Linq.Expressions.Expression(Of System.Func(Of Boolean)) = Function() Me.in_TransactionNumber > Me.in_WIList.Count
+
+            Return MyBase.RewriteExpressionTree(expressionTree)
         End Function
 
         <System.Diagnostics.DebuggerHiddenAttribute()>  _

@@ -403,6 +403,11 @@ Public Class System1_Login_Expressions
         Return False
     End Function
 
+    Public Function CanExecuteExpression(ByVal expressionText As String, ByVal isReference As Boolean, ByVal locations As Global.System.Collections.Generic.IList(Of Global.System.Activities.LocationReference), ByRef expressionId As Integer) As Boolean Implements Global.System.Activities.XamlIntegration.ICompiledExpressionRoot.CanExecuteExpression
+        ' Only the typed overload above is supported. Calling this one always throws.
+        Throw New Global.System.NotSupportedException
+    End Function
+
     ''' <summary>
     ''' Every expression here reads its variables through the locations list given at call time, so
     ''' no location names are requested up front.

@@ -1,0 +1,71 @@
+// Stand-in for the UiPath activity library of the namespaces UiPath.UIAutomationNext (.Enums,
+// .Activities, .API.*): the application card and its target app. Compile surface only: the card
+// gets its behaviour with the stand-in browser; until then running it throws.
+using System;
+using System.Activities;
+using System.Drawing;
+using UiPath.UIAutomationNext.Enums;
+
+namespace UiPath.UIAutomationNext
+{
+    /// <summary>The application (browser window) a card attaches to or opens.</summary>
+    public class TargetApp
+    {
+        public InArgument<string> Selector { get; set; }
+        public InArgument<string> Url { get; set; }
+        public NBrowserType BrowserType { get; set; }
+        public string Title { get; set; }
+        public bool IsExactTitleEnabled { get; set; }
+        public Rectangle Area { get; set; }
+        public string InformativeScreenshot { get; set; }
+        public string IconBase64 { get; set; }
+    }
+}
+
+namespace UiPath.UIAutomationNext.Enums
+{
+    public enum NBrowserType { Edge }
+    public enum NAppAttachMode { SingleWindow }
+    public enum NAppCloseMode { Never }
+    public enum NWindowResize { None }
+    public enum NApplicationCardVersion { V2 }
+    public enum NInteractionMode { Simulate }
+}
+
+namespace UiPath.UIAutomationNext.Activities
+{
+    /// <summary>Attaches to (or opens) the target app and runs Body in it.</summary>
+    public sealed class NApplicationCard : NativeActivity
+    {
+        public TargetApp TargetApp { get; set; }
+        public ActivityAction<object> Body { get; set; }
+        public NAppAttachMode AttachMode { get; set; }
+        public InArgument<string> OpenMode { get; set; }
+        public InArgument<NAppCloseMode> CloseMode { get; set; }
+        public NWindowResize WindowResize { get; set; }
+        public NInteractionMode InteractionMode { get; set; }
+        public NApplicationCardVersion Version { get; set; }
+        public InArgument<string> UserDataFolderMode { get; set; }
+        public InArgument<string> UserDataFolderPath { get; set; }
+        public InArgument<bool> IsIncognito { get; set; }
+        public InArgument<string> WebDriverMode { get; set; }
+        public bool? IsCVEnabled { get; set; }
+        public object OCREngine { get; set; }
+        public string ScopeGuid { get; set; }
+        public string ConnectionId { get; set; }
+        public string ConnectionName { get; set; }
+        public bool IsAuthenticationRequired { get; set; }
+        public InArgument<bool> ContinueOnError { get; set; }
+        public InArgument<double> Timeout { get; set; }
+        /// <summary>An element (of the stand-in browser) to attach to, and the one attached to.</summary>
+        public InArgument<object> InUiElement { get; set; }
+        public OutArgument<object> OutUiElement { get; set; }
+
+        protected override void Execute(NativeActivityContext context) =>
+            throw new NotImplementedException(nameof(NApplicationCard) + ": the stand-in has no UI automation yet.");
+    }
+}
+
+// Namespaces that the workflow classes import but take nothing from; each needs a type to exist.
+namespace UiPath.UIAutomationNext.API.Contracts { internal static class NamespacePlaceholder { } }
+namespace UiPath.UIAutomationNext.API.Models { internal static class NamespacePlaceholder { } }
