@@ -20,18 +20,19 @@ namespace Calculate_Client_Security_Hash1.System1
     public class System1_UpdateWorkItem : System.Activities.Activity
     {
         /// <summary>
+        /// This is concatenated into the update URL through ToString. For example, 42 gives
+        /// ".../work-items/update/42". The value is not range-checked, so zero or a negative number
+        /// still produces a URL.
+        /// </summary>
+        [System.ComponentModel.CategoryAttribute("Input")]
+        public System.Activities.InArgument<System.Int32> in_WIID { get; set; }
+
+        /// <summary>
         /// This is typed into the comment textarea as given. Null or empty values are passed
         /// straight to TypeInto without any check here.
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
         public System.Activities.InArgument<System.String> in_Comment { get; set; }
-
-        /// <summary>
-        /// This must match one of the entries in the SelectItem Items list ("---", "Open",
-        /// "Rejected", "Completed") for the dropdown to find it.
-        /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<System.String> in_Status { get; set; }
 
         /// <summary>
         /// This is in/out because the attach scope reads it as the browser to attach to and also
@@ -42,12 +43,11 @@ namespace Calculate_Client_Security_Hash1.System1
         public System.Activities.InOutArgument<UiPath.Core.Browser> io_AcmeBrowser { get; set; }
 
         /// <summary>
-        /// This is concatenated into the update URL through ToString. For example, 42 gives
-        /// ".../work-items/update/42". The value is not range-checked, so zero or a negative number
-        /// still produces a URL.
+        /// This must match one of the entries in the SelectItem Items list ("---", "Open",
+        /// "Rejected", "Completed") for the dropdown to find it.
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input")]
-        public System.Activities.InArgument<System.Int32> in_WIID { get; set; }
+        public System.Activities.InArgument<System.String> in_Status { get; set; }
 
         /// <summary>
         /// The dictionary must exist before anything calls InitFromConstructor, and it must exist

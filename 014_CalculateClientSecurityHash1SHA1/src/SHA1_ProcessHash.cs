@@ -20,10 +20,11 @@ namespace Calculate_Client_Security_Hash1.SHA1online
     public class SHA1_ProcessHash : System.Activities.Activity
     {
         /// <summary>
-        /// Text typed into the input box; the box is emptied first, so only this value is hashed.
+        /// Both read and written by the browser scope, so the caller gets back the browser it
+        /// attached to and can pass it to the next call.
         /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input")] // Category in Arguments panel
-        public System.Activities.InArgument<string> in_HashFormula { get; set; }
+        [System.ComponentModel.CategoryAttribute("Input/Output")] // Category in Arguments panel
+        public System.Activities.InOutArgument<UiPath.Core.Browser> io_SHABrowser { get; set; }
         /// <summary>
         /// Receives the full text of the result element; it is not assigned if any step before the
         /// read fails.
@@ -31,11 +32,10 @@ namespace Calculate_Client_Security_Hash1.SHA1online
         [System.ComponentModel.CategoryAttribute("Output")] // Category in Arguments panel
         public System.Activities.OutArgument<string> out_HashResult { get; set; }
         /// <summary>
-        /// Both read and written by the browser scope, so the caller gets back the browser it
-        /// attached to and can pass it to the next call.
+        /// Text typed into the input box; the box is emptied first, so only this value is hashed.
         /// </summary>
-        [System.ComponentModel.CategoryAttribute("Input/Output")] // Category in Arguments panel
-        public System.Activities.InOutArgument<UiPath.Core.Browser> io_SHABrowser { get; set; }
+        [System.ComponentModel.CategoryAttribute("Input")] // Category in Arguments panel
+        public System.Activities.InArgument<string> in_HashFormula { get; set; }
 
         /// <summary>
         /// Sets up expression metadata and a lazy body; no browser work happens at construction.

@@ -1,7 +1,7 @@
 // Stand-in for the robot host that starts the workflows: Robot.exe [workflow path] [name=value ...].
 // It asks the map of "Calculate Client Security Hash1" for the workflow (default Main.xaml), runs it
 // with the inputs converted to the argument types, prints the outputs, and exits 1 on an uncaught
-// exception.
+// exception. Ctrl+C is a request to stop, which the workflows read through ShouldStop.
 using System;
 using System.Activities;
 using System.Collections.Generic;
@@ -13,6 +13,12 @@ static class Program
 {
     static int Main(string[] args)
     {
+        // Ctrl+C asks the workflows to stop (the ShouldStop activity answers True); a second one ends the host.
+        Console.CancelKeyPress += (sender, e) =>
+        {
+            e.Cancel = !UiPath.Core.Activities.ShouldStop.StopRequested;
+            UiPath.Core.Activities.ShouldStop.StopRequested = true;
+        };
         var path = args.Length > 0 && !args[0].Contains("=") ? args[0] : "Main.xaml";
         try
         {

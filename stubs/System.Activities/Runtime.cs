@@ -37,7 +37,9 @@ namespace System.Activities
             foreach (var (name, type, direction) in Signature(GetType()))
             {
                 var location = Location.Create(type);
+                var defaultValue = (Argument)GetType().GetProperty(name).GetValue(this);
                 if (inputs != null && inputs.TryGetValue(name, out var value)) location.Value = value;
+                else if (direction != ArgumentDirection.Out && defaultValue?.Expression != null) location.Value = defaultValue.Expression.Evaluate(new Env(null, this));
                 env.Add(new RuntimeArgument(name, type, direction), location);
                 locations.Add((name, direction, location));
             }

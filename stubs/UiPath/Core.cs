@@ -1,13 +1,16 @@
 // Stand-in for the UiPath activity library of the namespace UiPath.Core: the browser handle, the
-// enums that the UI activities take, and the business exception. Only what the project names.
+// enums that the UI activities take, and the business and selector exceptions. Only what the
+// project names.
 using System;
 
 namespace UiPath.Core
 {
-    /// <summary>A handle to a browser window.</summary>
+    /// <summary>A handle to a browser window of the stand-in desktop (stubs/UiPath/Desktop.cs).</summary>
     public class Browser
     {
-        // Empty for now: the stand-in browser fills it in later (its window, page and process).
+        public Browser(StandIn.Window window) { Window = window; }
+        public StandIn.Window Window { get; }
+        public override string ToString() => "Browser " + Window;
     }
 
     public enum BrowserType
@@ -36,6 +39,12 @@ namespace UiPath.Core
     public enum Position
     {
         Center
+    }
+
+    /// <summary>A UI element that a selector names is not there (a real robot's selector timeout).</summary>
+    public class SelectorNotFoundException : Exception
+    {
+        public SelectorNotFoundException(string message) : base(message) { }
     }
 
     /// <summary>An exception that marks a business outcome (e.g. rejected credentials), not a fault.</summary>

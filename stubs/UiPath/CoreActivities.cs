@@ -1,5 +1,6 @@
 // Stand-in for the UiPath activity library of the namespace UiPath.Core.Activities (its general
-// activities: log, invoke workflow, comment, credentials; the UI activities are in UiAutomation.cs).
+// activities: log, invoke workflow, comment; the UI activities are in UiAutomation.cs, the
+// Orchestrator ones in Orchestrator.cs).
 // Only the members that the project's workflows and expression roots name.
 using System;
 using System.Activities;
@@ -7,7 +8,6 @@ using System.Collections.Generic;
 using System.Linq;
 using System.Reflection;
 using System.Runtime.ExceptionServices;
-using System.Security;
 
 namespace UiPath.Core.Activities
 {
@@ -101,23 +101,6 @@ namespace UiPath.Core.Activities
     {
         public string Text { get; set; }
         protected override void Execute(CodeActivityContext context) { }
-    }
-
-    public enum CacheStrategyEnum
-    {
-        None
-    }
-
-    public sealed class GetRobotCredential : CodeActivity
-    {
-        public InArgument<string> AssetName { get; set; }
-        public InArgument<string> FolderPath { get; set; }
-        public InArgument<int> TimeoutMS { get; set; }
-        public CacheStrategyEnum CacheStrategy { get; set; }
-        public OutArgument<string> Username { get; set; }
-        public OutArgument<SecureString> Password { get; set; }
-
-        protected override void Execute(CodeActivityContext context) => throw new NotImplementedException(nameof(GetRobotCredential));
     }
 
     /// <summary>The type of a workflow variable that the expression roots check; nothing implements it here.</summary>

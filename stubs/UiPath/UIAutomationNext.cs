@@ -1,9 +1,11 @@
 // Stand-in for the UiPath activity library of the namespaces UiPath.UIAutomationNext (.Enums,
-// .Activities, .API.*): the application card and its target app. Compile surface only: the card
-// gets its behaviour with the stand-in browser; until then running it throws.
+// .Activities, .API.*): the application card and its target app, acting on the stand-in desktop
+// and browser of Desktop.cs.
 using System;
 using System.Activities;
 using System.Drawing;
+using StandIn;
+using UiPath.Core;
 using UiPath.UIAutomationNext.Enums;
 
 namespace UiPath.UIAutomationNext
@@ -34,7 +36,11 @@ namespace UiPath.UIAutomationNext.Enums
 
 namespace UiPath.UIAutomationNext.Activities
 {
-    /// <summary>Attaches to (or opens) the target app and runs Body in it.</summary>
+    /// <summary>
+    /// Attaches to the window that the target app's selector fits, else opens its Url in a new
+    /// window, and runs Body in it (OutUiElement: the Browser handle). Opening and closing modes,
+    /// resizing and input methods are not modelled.
+    /// </summary>
     public sealed class NApplicationCard : NativeActivity
     {
         public TargetApp TargetApp { get; set; }
@@ -61,8 +67,18 @@ namespace UiPath.UIAutomationNext.Activities
         public InArgument<object> InUiElement { get; set; }
         public OutArgument<object> OutUiElement { get; set; }
 
-        protected override void Execute(NativeActivityContext context) =>
-            throw new NotImplementedException(nameof(NApplicationCard) + ": the stand-in has no UI automation yet.");
+        protected override void Execute(NativeActivityContext context)
+        {
+            try
+            {
+                var selector = context.GetValue(TargetApp.Selector);
+                var window = (string.IsNullOrEmpty(selector) ? null : Desktop.FindWindow(selector)) ?? Desktop.Open(context.GetValue(TargetApp.Url));
+                var browser = new Browser(window);
+                context.SetValue(OutUiElement, browser);
+                Desktop.InScope(window, () => context.ScheduleAction(Body, browser));
+            }
+            catch (Exception) when (context.GetValue(ContinueOnError)) { }
+        }
     }
 }
 

@@ -1,0 +1,58 @@
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
+using UiPath.Core;
+using Xunit;
+
+public class FrameworkWorkflowTests
+{
+    [Fact]
+    public void InitAllSettingsReadsTheShippedConfigAndFailsOnAMissingSheet()
+    {
+        var config = (Dictionary<string, object>)Robot.Run(@"Framework\InitAllSettings.xaml",
+            ("in_ConfigSheets", new[] { "Settings", "Constants" }))["out_Config"];
+
+        Assert.Equal("https://acme-system1.example", config["System1URL"]);
+        Assert.Equal("https://sha1-online.example", config["SHA1URL"]);
+        Assert.Equal("Calculate Client Security Hash", config["logF_BusinessProcessName"]);
+        Assert.Equal(2, Convert.ToInt32(config["MaxConsecutiveSystemExceptions"]));
+        Assert.True(Convert.ToBoolean(config["ShouldMarkJobAsFaulted"]));
+        Assert.Equal("The maximum number of consecutive system exceptions was reached.", config["ExceptionMessage_ConsecutiveErrors"]);
+        Assert.Equal("Processing Transaction Number: ", config["LogMessage_GetTransactionData"]);
+        Assert.Equal("Error getting transaction data for Transaction Number: ", config["LogMessage_GetTransactionDataError"]);
+
+        var error = Assert.ThrowsAny<Exception>(() => Robot.Run(@"Framework\InitAllSettings.xaml",
+            ("in_ConfigSheets", new[] { "Settings", "Secrets" })));
+        Assert.Contains("'Secrets'", error.Message);
+    }
+
+    [Fact]
+    public void SetTransactionStatusLogsSuccessBusinessAndSystemException()
+    {
+        string Status(Exception system, BusinessRuleException business) => Robot.Log(() => Robot.Run(@"Framework\SetTransactionStatus.xaml",
+            ("in_SystemException", system), ("in_BusinessException", business), ("in_Config", new Dictionary<string, object>()),
+            ("io_RetryNumber", 0), ("io_ConsecutiveSystemExceptions", 0), ("io_TransactionNumber", 1), ("in_TransactionID", "101")));
+
+        Assert.Equal("Info Transaction Successful.", Status(null, null).Trim());
+        Assert.Equal("Info Business rule exception.", Status(null, new BusinessRuleException("rejected")).Trim());
+        Assert.Equal("Info System exception.", Status(new Exception("page gone"), null).Trim());
+    }
+
+    [Fact]
+    public void TakeScreenshotLeavesAPngFileInTheFolder()
+    {
+        var folder = Path.Combine(Path.GetTempPath(), "screenshots-" + Guid.NewGuid().ToString("N"));
+        try
+        {
+            Robot.Run(@"Framework\TakeScreenshot.xaml", ("in_Folder", folder));
+            var file = Assert.Single(Directory.GetFiles(folder));
+            Assert.EndsWith(".png", file);
+            Assert.Equal(new byte[] { 0x89, (byte)'P', (byte)'N', (byte)'G' }, File.ReadAllBytes(file).Take(4));
+        }
+        finally
+        {
+            if (Directory.Exists(folder)) Directory.Delete(folder, true);
+        }
+    }
+}
