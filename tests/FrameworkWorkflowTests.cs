@@ -10,8 +10,8 @@ public class FrameworkWorkflowTests
     [Fact]
     public void InitAllSettingsReadsTheShippedConfigAndFailsOnAMissingSheet()
     {
-        var config = (Dictionary<string, object>)Robot.Run(@"Framework\InitAllSettings.xaml",
-            ("in_ConfigSheets", new[] { "Settings", "Constants" }))["out_Config"];
+        var outputs = Robot.Run(@"Framework\InitAllSettings.xaml", ("in_ConfigSheets", new[] { "Settings", "Constants" }));
+        var config = (Dictionary<string, object>)outputs["out_Config"];
 
         Assert.Equal("https://acme-system1.example", config["System1URL"]);
         Assert.Equal("https://sha1-online.example", config["SHA1URL"]);
@@ -21,6 +21,8 @@ public class FrameworkWorkflowTests
         Assert.Equal("The maximum number of consecutive system exceptions was reached.", config["ExceptionMessage_ConsecutiveErrors"]);
         Assert.Equal("Processing Transaction Number: ", config["LogMessage_GetTransactionData"]);
         Assert.Equal("Error getting transaction data for Transaction Number: ", config["LogMessage_GetTransactionDataError"]);
+        Assert.Equal("exceptions@mail.example", config["ExceptionMailTo"]);
+        Assert.Equal("exceptions@mail.example", outputs["out_AssetValue"]);
 
         var error = Assert.ThrowsAny<Exception>(() => Robot.Run(@"Framework\InitAllSettings.xaml",
             ("in_ConfigSheets", new[] { "Settings", "Secrets" })));
@@ -34,9 +36,9 @@ public class FrameworkWorkflowTests
             ("in_SystemException", system), ("in_BusinessException", business), ("in_Config", new Dictionary<string, object>()),
             ("io_RetryNumber", 0), ("io_ConsecutiveSystemExceptions", 0), ("io_TransactionNumber", 1), ("in_TransactionID", "101")));
 
-        Assert.Equal("Info Transaction Successful.", Status(null, null).Trim());
-        Assert.Equal("Info Business rule exception.", Status(null, new BusinessRuleException("rejected")).Trim());
-        Assert.Equal("Info System exception.", Status(new Exception("page gone"), null).Trim());
+        Assert.StartsWith("Info Transaction Successful.", Status(null, null));
+        Assert.StartsWith("Info Business rule exception.", Status(null, new BusinessRuleException("rejected")));
+        Assert.StartsWith("Info System exception.", Status(new Exception("page gone"), null));
     }
 
     [Fact]

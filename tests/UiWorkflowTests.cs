@@ -31,6 +31,15 @@ public class UiWorkflowTests : IDisposable
     static object OpenSha1() => Robot.Run(@"SHA1online\SHA1_Open.xaml", ("in_SHA1URL", Sha1Url))["out_SHABrowser"];
 
     [Fact]
+    public void CloseAllApplicationsLeavesNoAcmeOrSha1Window()
+    {
+        LogIn();
+        OpenSha1();
+        Robot.Run(@"Framework\CloseAllApplications.xaml");
+        Assert.Empty(Desktop.Windows);
+    }
+
+    [Fact]
     public void System1LoginHandsOutABrowserOnTheDashboard()
     {
         Assert.Equal("ACME System 1 - Dashboard", LogIn().Window.Title);

@@ -33,11 +33,24 @@ namespace Calculate_Client_Security_Hash1.Framework
 	public class Process : System.Activities.Activity
 	{
 		/// <summary>
-		/// Accepted but not read by any step of this sequence.
+		/// Work item id. It is passed both to the navigation step and to the update step, so the
+		/// item that is read is the same one that is updated.
 		/// </summary>
 		[System.ComponentModel.Category("Input")]
-		[System.ComponentModel.Description("Transaction item to be processed.")]
-		public System.Activities.InArgument<System.Data.DataRow> in_TransactionItem {get;set;}
+		public System.Activities.InArgument<int> in_WIID {get;set;}
+
+		/// <summary>
+		/// Passed by reference as io_SHABrowser to the hashing workflow only.
+		/// </summary>
+		[System.ComponentModel.Category("Input")]
+		public System.Activities.InArgument<UiPath.Core.Browser> in_SHABrowser {get;set;}
+		
+		/// <summary>
+		/// Bound by reference as io_AcmeBrowser in every System1 call. If an invoked workflow
+		/// replaces the browser, the change is seen by the steps after it.
+		/// </summary>
+		[System.ComponentModel.Category("Input")]
+		public System.Activities.InArgument<UiPath.Core.Browser> in_AcmeBrowser {get;set;}
 
 		/// <summary>
 		/// Must contain the key "System1URL". Its value is turned into text with ToString, so a
@@ -48,25 +61,12 @@ namespace Calculate_Client_Security_Hash1.Framework
 		public System.Activities.InArgument<System.Collections.Generic.Dictionary<string, object>> in_Config {get;set;}
 
 		/// <summary>
-		/// Work item id. It is passed both to the navigation step and to the update step, so the
-		/// item that is read is the same one that is updated.
+		/// Accepted but not read by any step of this sequence.
 		/// </summary>
 		[System.ComponentModel.Category("Input")]
-		public System.Activities.InArgument<int> in_WIID {get;set;}
+		[System.ComponentModel.Description("Transaction item to be processed.")]
+		public System.Activities.InArgument<System.Data.DataRow> in_TransactionItem {get;set;}
 
-		/// <summary>
-		/// Bound by reference as io_AcmeBrowser in every System1 call. If an invoked workflow
-		/// replaces the browser, the change is seen by the steps after it.
-		/// </summary>
-		[System.ComponentModel.Category("Input")]
-		public System.Activities.InArgument<UiPath.Core.Browser> in_AcmeBrowser {get;set;}
-
-		/// <summary>
-		/// Passed by reference as io_SHABrowser to the hashing workflow only.
-		/// </summary>
-		[System.ComponentModel.Category("Input")]
-		public System.Activities.InArgument<UiPath.Core.Browser> in_SHABrowser {get;set;}
-		
 		/// <summary>
 		/// Expression namespaces, references and the compiled root must all be set before the
 		/// runtime asks for Implementation.

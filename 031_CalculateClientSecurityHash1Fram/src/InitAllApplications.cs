@@ -24,13 +24,6 @@ namespace Calculate_Client_Security_Hash1.Framework
     public class InitAllApplications : System.Activities.Activity
     {
         /// <summary>
-        /// Must contain the keys "System1URL" and "SHA1URL"; a missing key makes the lookup throw,
-        /// and a null value makes the ToString call fail before the matching workflow is invoked.
-        /// </summary>
-        [CategoryAttribute("Input")]
-        [DescriptionAttribute("Dictionary structure to store configuration data of the process (settings, constants and assets).")]
-        public InArgument<System.Collections.Generic.Dictionary<string, object>> in_Config { get; set; }
-        /// <summary>
         /// Not read by any step of this sequence.
         /// </summary>
         [CategoryAttribute("Input")]
@@ -42,11 +35,12 @@ namespace Calculate_Client_Security_Hash1.Framework
         [CategoryAttribute("Input")]
         public InArgument<DataTable> in_TransactionData { get; set; }
         /// <summary>
-        /// Rows whose Type is 'WI5' and whose Status is 'Open'. When no row matches,
-        /// DataTable.Select returns an empty array rather than null.
+        /// Must contain the keys "System1URL" and "SHA1URL"; a missing key makes the lookup throw,
+        /// and a null value makes the ToString call fail before the matching workflow is invoked.
         /// </summary>
-        [CategoryAttribute("Output")]
-        public OutArgument<DataRow[]> out_WIList { get; set; }
+        [CategoryAttribute("Input")]
+        [DescriptionAttribute("Dictionary structure to store configuration data of the process (settings, constants and assets).")]
+        public InArgument<System.Collections.Generic.Dictionary<string, object>> in_Config { get; set; }
         /// <summary>
         /// Set by the login workflow, then passed by reference to the navigate and extract
         /// workflows, so whichever page they leave open is what the caller receives.
@@ -59,6 +53,12 @@ namespace Calculate_Client_Security_Hash1.Framework
         /// </summary>
         [CategoryAttribute("Output")]
         public OutArgument<UiPath.Core.Browser> out_SHABrowser { get; set; }
+        /// <summary>
+        /// Rows whose Type is 'WI5' and whose Status is 'Open'. When no row matches,
+        /// DataTable.Select returns an empty array rather than null.
+        /// </summary>
+        [CategoryAttribute("Output")]
+        public OutArgument<DataRow[]> out_WIList { get; set; }
         public InitAllApplications()
         {
             ConstructorIdRefDictionary = new System.Collections.Generic.Dictionary<object, string>();

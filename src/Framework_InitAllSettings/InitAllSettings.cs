@@ -12,7 +12,8 @@ namespace Calculate_Client_Security_Hash1.Framework;
 /// <summary>
 /// Reads the sheets in_ConfigSheets of the workbook in_ConfigFile (columns Name and Value, a header
 /// row) into one dictionary: each row's Value under its Name. A later row or sheet with the same
-/// Name wins; a row without a Name is left out.
+/// Name wins; a row without a Name is left out. Then each Orchestrator asset that the sheet Assets
+/// lists (columns Name and Asset) is read into the dictionary under its Name.
 /// </summary>
 [System.ComponentModel.Browsable(true)]
 [System.ComponentModel.Category("Calculate Client Security Hash1.Framework")]
@@ -26,7 +27,8 @@ public class InitAllSettings : Activity
     public InArgument<string> in_ConfigFile { get; set; }
 
     /// <summary>
-    /// Names of the sheets to read, in order. A sheet that the workbook lacks fails the run.
+    /// Names of the sheets to read, in order (Settings and Constants when the caller passes nothing).
+    /// A sheet that the workbook lacks fails the run.
     /// </summary>
     [System.ComponentModel.Category("Input")]
     public InArgument<string[]> in_ConfigSheets { get; set; }
@@ -37,9 +39,16 @@ public class InitAllSettings : Activity
     [System.ComponentModel.Category("Output")]
     public OutArgument<Dictionary<string, object>> out_Config { get; set; }
 
+    /// <summary>
+    /// The value of the last asset that the sheet Assets lists.
+    /// </summary>
+    [System.ComponentModel.Category("Output")]
+    public OutArgument<object> out_AssetValue { get; set; }
+
     public InitAllSettings()
     {
         in_ConfigFile = new InArgument<string>(new Literal<string>("Data\\Config.xlsx"));
+        in_ConfigSheets = new InArgument<string[]>(new Literal<string[]>(new[] { "Settings", "Constants" }));
         // Assigning the delegate means the activity tree is built when the runtime asks for it.
         Implementation = BuildImplementation;
     }
@@ -49,11 +58,14 @@ public class InitAllSettings : Activity
         var config = new Variable<Dictionary<string, object>>("config");
         var sheet = new DelegateInArgument<string>("sheet");
         var settings = new Variable<DataTable>("settings");
+        var assets = new Variable<DataTable>("assets");
+        var asset = new DelegateInArgument<DataRow>("asset");
+        var assetValue = new Variable<object>("assetValue");
 
         return new Sequence
         {
             DisplayName = "Initialize All Settings",
-            Variables = { config },
+            Variables = { config, assets },
             Activities =
             {
                 new Assign
@@ -102,6 +114,43 @@ public class InitAllSettings : Activity
                         }
                     },
                     DisplayName = "For each sheet"
+                },
+                new ReadRange
+                {
+                    WorkbookPath = new InArgument<string>(new ArgumentValue<string>("in_ConfigFile")),
+                    SheetName = new InArgument<string>("Assets"),
+                    AddHeaders = true,
+                    DataTable = new OutArgument<DataTable>(assets),
+                    DisplayName = "Read Range Assets"
+                },
+                new UiPath.Core.Activities.ForEach<DataRow>
+                {
+                    Values = new InArgument<IEnumerable>(ctx => assets.Get(ctx).Rows),
+                    Body = new ActivityAction<DataRow>
+                    {
+                        Argument = asset,
+                        Handler = new Sequence
+                        {
+                            DisplayName = "Get the asset",
+                            Variables = { assetValue },
+                            Activities =
+                            {
+                                new UiPath.Core.Activities.GetAsset
+                                {
+                                    AssetName = new InArgument<string>(ctx => asset.Get(ctx)["Asset"].ToString()),
+                                    Value = new OutArgument<object>(assetValue),
+                                    DisplayName = "Get Asset"
+                                },
+                                new Assign
+                                {
+                                    To = new OutArgument<object>(new ArgumentReference<object>("out_AssetValue")),
+                                    Value = new InArgument<object>(ctx => config.Get(ctx)[asset.Get(ctx)["Name"].ToString()] = assetValue.Get(ctx)),
+                                    DisplayName = "Add the asset to config"
+                                }
+                            }
+                        }
+                    },
+                    DisplayName = "For each asset"
                 },
                 new Assign
                 {

@@ -35,7 +35,9 @@ static class Program
                 inputs[name] = TypeDescriptor.GetConverter(type).ConvertFromInvariantString(pair.Substring(name.Length + 1));
             }
             foreach (var output in WorkflowInvoker.Invoke(workflow, inputs))
-                Console.WriteLine(output.Key + " = " + output.Value);
+                Console.WriteLine(output.Key + " = " + (output.Value is System.Collections.IDictionary entries
+                    ? string.Concat(entries.Keys.Cast<object>().Select(key => Environment.NewLine + "  " + key + " = " + entries[key]))
+                    : output.Value));
             return 0;
         }
         catch (Exception e)

@@ -14,13 +14,30 @@ namespace UiPath.Core.Activities
     public enum LogLevel
     {
         Trace,
-        Info
+        Info,
+        Warn,
+        Error,
+        Fatal
     }
 
-    /// <summary>The robot's log: one line per message on the console.</summary>
+    /// <summary>The robot's log: one line per message on the console, carrying the log fields added so far.</summary>
     internal static class RobotLog
     {
-        internal static void Write(LogLevel level, object message) => Console.Out.WriteLine(level + " " + message);
+        internal static readonly Dictionary<string, object> Fields = new Dictionary<string, object>();
+
+        internal static void Write(LogLevel level, object message) =>
+            Console.Out.WriteLine(level + " " + message + string.Concat(Fields.Select(f => " [" + f.Key + "=" + f.Value + "]")));
+    }
+
+    /// <summary>Adds fields that every following log line carries.</summary>
+    public sealed class AddLogFields : CodeActivity
+    {
+        public Dictionary<string, InArgument> Fields { get; } = new Dictionary<string, InArgument>();
+
+        protected override void Execute(CodeActivityContext context)
+        {
+            foreach (var field in Fields) RobotLog.Fields[field.Key] = field.Value.Get(context);
+        }
     }
 
     /// <summary>Writes <c>Level message</c> to the robot's log.</summary>

@@ -55,6 +55,8 @@ namespace StandIn
         public string Title { get; }
         public IList<Element> Elements { get; }
         internal string WindowName { get; set; }
+        /// <summary>Whether a key (SendHotkey) closes the window that shows the page (null: no key does).</summary>
+        internal Func<string, bool> ClosesOnKey { get; set; }
     }
 
     /// <summary>A browser window (one tab) with its page and its back history.</summary>

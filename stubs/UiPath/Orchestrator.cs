@@ -1,4 +1,4 @@
-// Stand-in for Orchestrator as the robot sees it (the activities GetRobotCredential and ShouldStop
+// Stand-in for Orchestrator as the robot sees it (the activities GetRobotCredential, GetAsset and ShouldStop
 // of the namespace UiPath.Core.Activities). Assets come from an XML file: the one that the
 // environment variable ROBOT_ASSETS names, else Orchestrator.Assets.xml next to this file (copied
 // to bin/). Folders are not modelled: an asset is found by name alone. "Stop" is what the robot
@@ -33,14 +33,28 @@ namespace UiPath.Core.Activities
 
         protected override void Execute(CodeActivityContext context)
         {
-            var name = context.GetValue(AssetName);
-            var file = Environment.GetEnvironmentVariable(AssetsVariable);
-            if (string.IsNullOrEmpty(file)) file = Path.Combine(Path.GetDirectoryName(typeof(GetRobotCredential).Assembly.Location), AssetsFile);
-            var asset = XDocument.Load(file).Root.Elements("Credential").FirstOrDefault(a => (string)a.Attribute("Name") == name)
-                ?? throw new InvalidOperationException("Could not find the credential asset '" + name + "' in " + file + ".");
+            var asset = Find("Credential", context.GetValue(AssetName));
             context.SetValue(Username, (string)asset.Attribute("Username"));
             context.SetValue(Password, new NetworkCredential("", (string)asset.Attribute("Password")).SecurePassword);
         }
+
+        internal static XElement Find(string kind, string name)
+        {
+            var file = Environment.GetEnvironmentVariable(AssetsVariable);
+            if (string.IsNullOrEmpty(file)) file = Path.Combine(Path.GetDirectoryName(typeof(GetRobotCredential).Assembly.Location), AssetsFile);
+            return XDocument.Load(file).Root.Elements(kind).FirstOrDefault(a => (string)a.Attribute("Name") == name)
+                ?? throw new InvalidOperationException("Could not find the " + kind.ToLower() + " asset '" + name + "' in " + file + ".");
+        }
+    }
+
+    /// <summary>Hands out the value of a text asset (<c>&lt;Asset Name= Value= /&gt;</c>).</summary>
+    public sealed class GetAsset : CodeActivity
+    {
+        public InArgument<string> AssetName { get; set; }
+        public OutArgument<object> Value { get; set; }
+
+        protected override void Execute(CodeActivityContext context) =>
+            context.SetValue(Value, (string)GetRobotCredential.Find("Asset", context.GetValue(AssetName)).Attribute("Value"));
     }
 
     /// <summary>Answers whether the robot was asked to stop.</summary>

@@ -194,6 +194,14 @@ namespace UiPath.Core.Activities
         protected override void Act(CodeActivityContext context) => WindowOf(context.GetValue(Browser)).GoBack();
     }
 
+    public sealed class NavigateTo : UiActivity
+    {
+        public InArgument<string> Url { get; set; }
+
+        /// <summary>Loads the URL in the window of the enclosing browser scope.</summary>
+        protected override void Act(CodeActivityContext context) => WindowOf(null).Navigate(WebApps.Load(context.GetValue(Url)));
+    }
+
     public sealed class UiElementExists : UiActivity
     {
         public Target Target { get; set; }
@@ -318,12 +326,13 @@ namespace UiPath.Core.Activities
         public InArgument<int> DelayBefore { get; set; }
         public InArgument<int> DelayBetweenKeys { get; set; }
 
-        /// <summary>Checks that the target (the named element, else the scope's window) is there; keys change nothing on the stand-in pages.</summary>
+        /// <summary>Checks that the target (the named element, else the scope's window) is there; a key changes nothing on the stand-in pages, except that it closes the window of a page that it closes (the update popup after a save).</summary>
         protected override void Act(CodeActivityContext context)
         {
             var selector = SelectorOf(context, Target);
-            if (string.IsNullOrEmpty(selector)) WindowOf(null);
-            else Desktop.GetElement(selector);
+            var window = string.IsNullOrEmpty(selector) ? WindowOf(null) : Desktop.GetWindow(selector);
+            if (!string.IsNullOrEmpty(selector)) Desktop.GetElement(selector);
+            if (window.Page.ClosesOnKey?.Invoke(context.GetValue(Key)) == true) Desktop.Close(window);
         }
     }
 

@@ -5,7 +5,8 @@
 // - ACME System 1: users and work items come from AcmeSystem1.xml (next to this file, copied to
 //   bin/); what the update page saves is kept in memory for the process. Pages (by path):
 //   /login (also / when logged out), /dashboard (also / when logged in), /work-items,
-//   /work-items/<WIID> (details), /work-items/update/<WIID> (in window 'WI-Update'). Logged out,
+//   /work-items/<WIID> (details), /work-items/update/<WIID> (in window 'WI-Update', a popup: once
+//   saved, Enter dismisses its confirmation and the window closes itself). Logged out,
 //   every page is the log-in page. The session is shared by all windows, as a browser's cookie is.
 // - SHA1 online: a form (textToHashId, submit) whose result page shows result-sha1, the SHA-1 of
 //   the text in lower-case hex.
@@ -153,9 +154,10 @@ namespace StandIn
 
         static readonly string[] Statuses = { "---", "Open", "Rejected", "Completed" };
 
-        /// <summary>The update page: newComment, the status drop-down (first BUTTON), buttonUpdate; it names its window WI-Update.</summary>
+        /// <summary>The update page: newComment, the status drop-down (first BUTTON), buttonUpdate; it names its window WI-Update and closes it on Enter after a save.</summary>
         static Page Update(string site, WorkItem item)
         {
+            var saved = false;
             var comment = new Element { Tag = "TEXTAREA", Id = "newComment", Name = "newComment" };
             var status = new Element { Tag = "BUTTON", Type = "button", InnerText = Statuses[0], Value = Statuses[0], Options = Statuses };
             var message = new Element { Tag = "DIV" };
@@ -165,12 +167,14 @@ namespace StandIn
                 if (comment.Value != "") item.Comment = comment.Value;
                 if (status.Value != Statuses[0]) item.Status = status.Value;
                 message.InnerText = "Work item " + item.WIID + " updated.";
+                saved = true;
                 return null;
             };
             var info = new Element { Tag = "DIV", InnerText = "WIID: " + item.WIID + Environment.NewLine + "Status: " + item.Status };
             return new Page(site + "/work-items/update/" + item.WIID, "ACME System 1", new Element { Tag = "H1", InnerText = "Update Work Item" }, info, comment, status, update, message)
             {
-                WindowName = "WI-Update"
+                WindowName = "WI-Update",
+                ClosesOnKey = key => saved && string.Equals(key, "enter", StringComparison.OrdinalIgnoreCase)
             };
         }
     }
