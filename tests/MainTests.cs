@@ -54,6 +54,20 @@ public class MainTests : IDisposable
     }
 
     [Fact]
+    public void MainAskedToStopTakesNoTransactionAndClosesUp()
+    {
+        ShouldStop.StopRequested = true;
+        try
+        {
+            var log = Robot.Log(() => Robot.Run("Main.xaml"));
+            Assert.Contains("Stop process requested.", log);
+            Assert.DoesNotContain("Started Process", log);
+            Assert.Empty(Desktop.Windows);
+        }
+        finally { ShouldStop.StopRequested = false; }
+    }
+
+    [Fact]
     public void MainWithAWrongCredentialClosesUpAndEndsFaulted()
     {
         var assets = Path.GetTempFileName();

@@ -140,6 +140,7 @@ namespace StandIn
         {
             windows.Remove(window);
             window.Closed = true;
+            if (windows.Count == 0) AcmeSystem1.LogOut();
         }
 
         /// <summary>Closes every window (tests start from an empty desktop).</summary>

@@ -7,7 +7,8 @@
 //   /login (also / when logged out), /dashboard (also / when logged in), /work-items,
 //   /work-items/<WIID> (details), /work-items/update/<WIID> (in window 'WI-Update', a popup: once
 //   saved, Enter dismisses its confirmation and the window closes itself). Logged out,
-//   every page is the log-in page. The session is shared by all windows, as a browser's cookie is.
+//   every page is the log-in page. The session is shared by all windows, as a browser's cookie is,
+//   and ends when the browser's last window closes.
 // - SHA1 online: a form (textToHashId, submit) whose result page shows result-sha1, the SHA-1 of
 //   the text in lower-case hex.
 using System;
@@ -66,8 +67,10 @@ namespace StandIn
         public static void Reset()
         {
             workItems = null;
-            user = null;
+            LogOut();
         }
+
+        internal static void LogOut() => user = null;
 
         static void Load()
         {
