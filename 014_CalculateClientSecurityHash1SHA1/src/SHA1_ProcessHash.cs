@@ -6,7 +6,6 @@ using System.Activities;
 using System.Activities.Expressions;
 using System.Activities.Statements;
 using Microsoft.VisualBasic.Activities;
-using UiPath.UIAutomationNext.API.Contracts;
 using System.Windows.Markup;
 
 namespace Calculate_Client_Security_Hash1.SHA1online

@@ -16,8 +16,6 @@ using System.Xml;
 using UiPath.Core;
 using UiPath.Core.Activities;
 
-using UiPath.UIAutomationNext.API.Contracts;
-using UiPath.UIAutomationNext.API.Models;
 using UiPath.UIAutomationNext.Enums;
 
 using Microsoft.VisualBasic;

@@ -82,6 +82,3 @@ namespace UiPath.UIAutomationNext.Activities
     }
 }
 
-// Namespaces that the workflow classes import but take nothing from; each needs a type to exist.
-namespace UiPath.UIAutomationNext.API.Contracts { internal static class NamespacePlaceholder { } }
-namespace UiPath.UIAutomationNext.API.Models { internal static class NamespacePlaceholder { } }
