@@ -172,8 +172,6 @@ namespace System.Activities
         public object GetValue(Argument argument) => argument?.Get(this);
         public void SetValue<T>(OutArgument<T> argument, T value) => argument?.Set(this, value);
         public void SetValue<T>(InOutArgument<T> argument, T value) => argument?.Set(this, value);
-        public T GetValue<T>(LocationReference reference) => (T)Env.Find(reference).Value;
-        public void SetValue<T>(LocationReference reference, T value) => Env.Find(reference).Value = value;
     }
 
     public class CodeActivityContext : ActivityContext
@@ -292,7 +290,6 @@ namespace System.Activities
 
     public abstract class Argument
     {
-        public const string ResultValue = "Result";
         public ActivityWithResult Expression { get; set; }
         public int EvaluationOrder { get; set; }
         public abstract ArgumentDirection Direction { get; }
@@ -315,8 +312,6 @@ namespace System.Activities
         {
             if (Expression != null) ((Location)Expression.Evaluate(context.Env)).Value = value;
         }
-
-        public Location GetLocation(ActivityContext context) => Expression == null ? null : (Location)Expression.Evaluate(context.Env);
     }
 
     public abstract class InArgument : Argument
