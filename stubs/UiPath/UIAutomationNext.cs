@@ -1,5 +1,5 @@
-// Stand-in for the UiPath activity library of the namespaces UiPath.UIAutomationNext (.Enums,
-// .Activities, .API.*): the application card and its target app, acting on the stand-in desktop
+// Stand-in for the UiPath activity library of the namespaces UiPath.UIAutomationNext (.Enums
+// and .Activities): the application card and its target app, acting on the stand-in desktop
 // and browser of Desktop.cs.
 using System;
 using System.Activities;
