@@ -6,13 +6,12 @@ using System.Activities.XamlIntegration;
 
 namespace System.Activities.Expressions
 {
-    public sealed class Literal<T> : CodeActivity<T>
+    public sealed class Literal<T> : Activity<T>
     {
         public Literal() { }
         public Literal(T value) { Value = value; }
         public T Value { get; set; }
         internal override object Evaluate(Env env) => Value;
-        protected override T Execute(CodeActivityContext context) => Value;
     }
 
     internal sealed class LambdaValue<T> : Activity<T>

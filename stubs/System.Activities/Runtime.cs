@@ -15,50 +15,37 @@ namespace System.Activities
         protected virtual Func<Activity> Implementation { get; set; }
         internal ICompiledExpressionRoot CompiledRoot;
 
-        /// <summary>Runs the activity in the caller's scope.</summary>
-        internal virtual void Run(Env env)
-        {
-            if (Implementation == null) throw new NotSupportedException(GetType().FullName + " has no implementation.");
-            var args = ArgumentsOf(this);
-            var ctx = new ActivityContext(env);
-            var inputs = new Dictionary<string, object>();
-            foreach (var (name, arg) in args)
-                if (arg != null && arg.Direction != ArgumentDirection.Out && arg.Expression != null) inputs[name] = arg.Get(ctx);
-            var outputs = Invoke(inputs);
-            foreach (var (name, arg) in args)
-                if (arg != null && arg.Direction != ArgumentDirection.In && arg.Expression != null) arg.Set(ctx, outputs[name]);
-        }
+        /// <summary>Runs the activity in the caller's scope; a workflow runs only on its own (WorkflowInvoker, InvokeWorkflowFile).</summary>
+        internal virtual void Run(Env env) =>
+            throw new NotSupportedException(GetType().FullName + " runs only as a workflow of its own.");
 
-        /// <summary>Runs this workflow's implementation with its arguments set from the inputs.</summary>
+        /// <summary>Runs this workflow's implementation with its arguments set from the inputs, or else from their defaults.</summary>
         internal IDictionary<string, object> Invoke(IDictionary<string, object> inputs)
         {
+            var properties = ArgumentProperties(GetType()).ToList();
+            foreach (var name in inputs.Keys)
+                if (!properties.Any(p => p.Name == name)) throw new ArgumentException("Workflow " + GetType().FullName + " has no argument " + name + ".");
             var env = new Env(null, this);
-            var locations = new List<(string, ArgumentDirection, Location)>();
-            foreach (var (name, type, direction) in Signature(GetType()))
+            var outputs = new Dictionary<string, Location>();
+            foreach (var property in properties)
             {
+                var type = property.PropertyType.GetGenericArguments().FirstOrDefault() ?? typeof(object);
+                var direction = Argument.DirectionOf(property.PropertyType);
                 var location = Location.Create(type);
-                var defaultValue = (Argument)GetType().GetProperty(name).GetValue(this);
-                if (inputs != null && inputs.TryGetValue(name, out var value)) location.Value = value;
+                var defaultValue = (Argument)property.GetValue(this);
+                if (inputs.TryGetValue(property.Name, out var value)) location.Value = value;
                 else if (direction != ArgumentDirection.Out && defaultValue?.Expression != null) location.Value = defaultValue.Expression.Evaluate(new Env(null, this));
-                env.Add(new RuntimeArgument(name, type, direction), location);
-                locations.Add((name, direction, location));
+                env.Add(new RuntimeArgument(property.Name, type, direction), location);
+                if (direction != ArgumentDirection.In) outputs[property.Name] = location;
             }
-            foreach (var name in inputs?.Keys ?? Enumerable.Empty<string>())
-                if (!locations.Any(l => l.Item1 == name)) throw new ArgumentException("Workflow " + GetType().FullName + " has no argument " + name + ".");
             Implementation().Run(env);
-            return locations.Where(l => l.Item2 != ArgumentDirection.In).ToDictionary(l => l.Item1, l => l.Item3.Value);
+            return outputs.ToDictionary(o => o.Key, o => o.Value.Value);
         }
 
-        internal static IEnumerable<PropertyInfo> ArgumentProperties(Type type) =>
+        static IEnumerable<PropertyInfo> ArgumentProperties(Type type) =>
             type.GetProperties(BindingFlags.Public | BindingFlags.Instance)
                 .Where(p => typeof(Argument).IsAssignableFrom(p.PropertyType))
                 .OrderBy(p => p.DeclaringType == type ? 0 : 1).ThenBy(p => p.MetadataToken);
-
-        internal static IEnumerable<(string, Argument)> ArgumentsOf(Activity a) =>
-            ArgumentProperties(a.GetType()).Select(p => (p.Name, (Argument)p.GetValue(a))).ToList();
-
-        internal static IEnumerable<(string, Type, ArgumentDirection)> Signature(Type type) =>
-            ArgumentProperties(type).Select(p => (p.Name, p.PropertyType.GetGenericArguments().FirstOrDefault() ?? typeof(object), Argument.DirectionOf(p.PropertyType)));
     }
 
     public abstract class ActivityWithResult : Activity

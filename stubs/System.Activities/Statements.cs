@@ -3,12 +3,10 @@ using System.Collections.ObjectModel;
 
 namespace System.Activities.Statements
 {
-    public sealed class Sequence : NativeActivity
+    public sealed class Sequence : Activity
     {
         public Collection<Variable> Variables { get; } = new Collection<Variable>();
         public Collection<Activity> Activities { get; } = new Collection<Activity>();
-
-        protected override void Execute(NativeActivityContext context) { }
 
         internal override void Run(Env env)
         {
@@ -59,13 +57,11 @@ namespace System.Activities.Statements
         internal override void Run(Env env, Exception exception) => Action?.Run(env, (TException)exception);
     }
 
-    public sealed class TryCatch : NativeActivity
+    public sealed class TryCatch : Activity
     {
         public Activity Try { get; set; }
         public Collection<Catch> Catches { get; } = new Collection<Catch>();
         public Activity Finally { get; set; }
-
-        protected override void Execute(NativeActivityContext context) { }
 
         internal override void Run(Env env)
         {
@@ -85,13 +81,11 @@ namespace System.Activities.Statements
     }
 
     /// <summary>Runs its states from InitialState until a final state has run its Entry.</summary>
-    public sealed class StateMachine : NativeActivity
+    public sealed class StateMachine : Activity
     {
         public State InitialState { get; set; }
         public Collection<State> States { get; } = new Collection<State>();
         public Collection<Variable> Variables { get; } = new Collection<Variable>();
-
-        protected override void Execute(NativeActivityContext context) { }
 
         internal override void Run(Env env)
         {

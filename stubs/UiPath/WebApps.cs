@@ -129,7 +129,7 @@ namespace StandIn
         {
             Link(site, "Dashboard", "/dashboard"),
             Link(site, "Work Items", "/work-items"),
-            new Element { Tag = "A", InnerText = "Log Out", OnClick = () => { user = null; return LogIn(site, false); } },
+            new Element { Tag = "A", InnerText = "Log Out", OnClick = () => { LogOut(); return LogIn(site, false); } },
         };
 
         static Page Dashboard(string site) =>
