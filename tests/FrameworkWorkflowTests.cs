@@ -2,7 +2,9 @@ using System;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
+using StandIn;
 using UiPath.Core;
+using UiPath.Core.Activities;
 using Xunit;
 
 public class FrameworkWorkflowTests
@@ -56,5 +58,43 @@ public class FrameworkWorkflowTests
         {
             if (Directory.Exists(folder)) Directory.Delete(folder, true);
         }
+    }
+
+    [Fact]
+    public void GetAppCredentialsHandsOutTheUserNameOfTheAssetAndFailsOnAnUnknownOne()
+    {
+        var assets = Path.GetTempFileName();
+        File.WriteAllText(assets, "<Assets><Credential Name='MailCredential' Username='mail.user@mail.example' Password='secret' /></Assets>");
+        Environment.SetEnvironmentVariable(GetRobotCredential.AssetsVariable, assets);
+        try
+        {
+            Assert.Equal("mail.user@mail.example", Robot.Run(@"Framework\GetAppCredentials.xaml", ("in_Credential", "MailCredential"))["out_Username"]);
+            var error = Assert.ThrowsAny<Exception>(() => Robot.Run(@"Framework\GetAppCredentials.xaml", ("in_Credential", "AcmeCredential")));
+            Assert.Contains("'AcmeCredential'", error.Message);
+        }
+        finally
+        {
+            Environment.SetEnvironmentVariable(GetRobotCredential.AssetsVariable, null);
+            File.Delete(assets);
+        }
+    }
+
+    [Fact]
+    public void RetryCurrentTransactionCountsTheRetryNumberUp()
+    {
+        Assert.Equal(3, Robot.Run(@"Framework\RetryCurrentTransaction.xaml", ("io_RetryNumber", 2))["io_RetryNumber"]);
+    }
+
+    [Fact]
+    public void KillAllProcessesEndsTheBrowserThatSha1OpenLeftOpen()
+    {
+        try
+        {
+            Robot.Run(@"SHA1online\SHA1_Open.xaml", ("in_SHA1URL", "https://sha1-online.example"));
+            Assert.Contains(Desktop.Windows, w => w.Title.StartsWith("SHA1"));
+            Robot.Run(@"Framework\KillAllProcesses.xaml");
+            Assert.DoesNotContain(Desktop.Windows, w => w.Title.StartsWith("SHA1"));
+        }
+        finally { Desktop.Reset(); }
     }
 }

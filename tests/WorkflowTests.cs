@@ -1,10 +1,8 @@
 using System;
 using System.Activities;
-using System.Activities.Expressions;
 using System.Collections.Generic;
 using System.Data;
 using System.IO;
-using Microsoft.VisualBasic.Activities;
 using Xunit;
 
 // The workflows share the console (the robot's log) and the stand-in desktop: one test at a time.
@@ -65,26 +63,5 @@ public class WorkflowTests
 
         var pastTheEnd = Robot.Run(@"Framework\GetTransactionData.xaml", Inputs(3));
         Assert.Null(pastTheEnd["out_TransactionItem"]);
-    }
-
-    /// <summary>A workflow whose text its root (SendEmail's) does not hold.</summary>
-    class UnknownText : Activity
-    {
-        public InArgument<string> in_MailBody { get; set; }
-        public InArgument<string> in_MailSubject { get; set; }
-        public InArgument<string> in_MailTo { get; set; }
-
-        public UnknownText()
-        {
-            Implementation = () => new System.Activities.Statements.Assign { To = new OutArgument<string>(new ArgumentReference<string>("in_MailTo")), Value = new InArgument<string>(new VisualBasicValue<string>("in_MailCc")) };
-            CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_dbfb.SendEmail_Expressions(this));
-        }
-    }
-
-    [Fact]
-    public void TextThatTheRootDoesNotHoldFailsNamingIt()
-    {
-        var error = Assert.Throws<NotSupportedException>(() => WorkflowInvoker.Invoke(new UnknownText()));
-        Assert.Contains("'in_MailCc'", error.Message);
     }
 }

@@ -43,7 +43,7 @@ namespace UiPath.Core.Activities
             var file = Environment.GetEnvironmentVariable(AssetsVariable);
             if (string.IsNullOrEmpty(file)) file = Path.Combine(Path.GetDirectoryName(typeof(GetRobotCredential).Assembly.Location), AssetsFile);
             return XDocument.Load(file).Root.Elements(kind).FirstOrDefault(a => (string)a.Attribute("Name") == name)
-                ?? throw new InvalidOperationException("Could not find the " + kind.ToLower() + " asset '" + name + "' in " + file + ".");
+                ?? throw new InvalidOperationException("Could not find the asset '" + name + "' in " + file + ".");
         }
     }
 

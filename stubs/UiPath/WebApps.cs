@@ -3,7 +3,8 @@
 // is ACME System 1, one containing "sha1" is SHA1 online; any other gives an empty page (the site
 // does not open).
 // - ACME System 1: users and work items come from AcmeSystem1.xml (next to this file, copied to
-//   bin/); what the update page saves is kept in memory for the process. Pages (by path):
+//   bin/); what the update page saves is kept in memory for the process and written to the console
+//   as a server's log line (WIID, status, comment). Pages (by path):
 //   /login (also / when logged out), /dashboard (also / when logged in), /work-items,
 //   /work-items/<WIID> (details), /work-items/update/<WIID> (in window 'WI-Update', a popup: once
 //   saved, Enter dismisses its confirmation and the window closes itself). Logged out,
@@ -170,6 +171,7 @@ namespace StandIn
                 if (comment.Value != "") item.Comment = comment.Value;
                 if (status.Value != Statuses[0]) item.Status = status.Value;
                 message.InnerText = "Work item " + item.WIID + " updated.";
+                Console.WriteLine("ACME System 1 saved work item " + item.WIID + ": status " + item.Status + ", comment " + item.Comment);
                 saved = true;
                 return null;
             };
