@@ -423,6 +423,14 @@ namespace Advanced_Project.System1 {
             this.IdRefDictionary.Add(node, idRef);
             return node;
         }
+        
+        /// <summary>
+        /// Typed form of Init that hands the node back with its own type.
+        /// </summary>
+        private T Init<T>(T node, string idRef) {
+            this.Init((object)node, idRef);
+            return node;
+        }
         #endregion
         
         #region Arguments
