@@ -32,9 +32,9 @@ namespace System.Activities
                 var type = property.PropertyType.GetGenericArguments().FirstOrDefault() ?? typeof(object);
                 var direction = Argument.DirectionOf(property.PropertyType);
                 var location = Location.Create(type);
-                var defaultValue = (Argument)property.GetValue(this);
+                var argument = (Argument)property.GetValue(this);
                 if (inputs.TryGetValue(property.Name, out var value)) location.Value = value;
-                else if (direction != ArgumentDirection.Out && defaultValue?.Expression != null) location.Value = defaultValue.Expression.Evaluate(new Env(null, this));
+                else if (direction != ArgumentDirection.Out && argument?.Expression != null) location.Value = argument.Expression.Evaluate(new Env(null, this));
                 env.Add(new RuntimeArgument(property.Name, type, direction), location);
                 if (direction != ArgumentDirection.In) outputs[property.Name] = location;
             }

@@ -63,8 +63,9 @@ namespace UiPath.UIAutomationNext.Activities
         public bool IsAuthenticationRequired { get; set; }
         public InArgument<bool> ContinueOnError { get; set; }
         public InArgument<double> Timeout { get; set; }
-        /// <summary>An element (of the stand-in browser) to attach to, and the one attached to.</summary>
+        /// <summary>Not read: the card attaches by the target app's selector.</summary>
         public InArgument<object> InUiElement { get; set; }
+        /// <summary>The element (of the stand-in browser) attached to.</summary>
         public OutArgument<object> OutUiElement { get; set; }
 
         protected override void Execute(NativeActivityContext context)

@@ -88,7 +88,7 @@ namespace UiPath.Core.Activities
             try
             {
                 var browser = new Browser(Pick(context));
-                Handing(context, browser);
+                HandOut(context, browser);
                 Desktop.InScope(browser.Window, () => context.ScheduleAction(Body, browser));
             }
             catch (Exception) when (context.GetValue(ContinueOnError)) { }
@@ -98,7 +98,7 @@ namespace UiPath.Core.Activities
         protected abstract Window Pick(NativeActivityContext context);
 
         /// <summary>Hands the window out (before the body runs).</summary>
-        protected abstract void Handing(NativeActivityContext context, Browser browser);
+        protected abstract void HandOut(NativeActivityContext context, Browser browser);
     }
 
     public sealed class OpenBrowser : UiScopeActivity
@@ -118,7 +118,7 @@ namespace UiPath.Core.Activities
 
         /// <summary>Opens the URL in a new window.</summary>
         protected override Window Pick(NativeActivityContext context) => Desktop.Open(context.GetValue(Url));
-        protected override void Handing(NativeActivityContext context, Browser browser) => context.SetValue(UiBrowser, browser);
+        protected override void HandOut(NativeActivityContext context, Browser browser) => context.SetValue(UiBrowser, browser);
     }
 
     public sealed class BrowserScope : UiScopeActivity
@@ -142,7 +142,7 @@ namespace UiPath.Core.Activities
             return Desktop.GetWindow(selector);
         }
 
-        protected override void Handing(NativeActivityContext context, Browser browser) => context.SetValue(UiBrowser, browser);
+        protected override void HandOut(NativeActivityContext context, Browser browser) => context.SetValue(UiBrowser, browser);
     }
 
     public sealed class GetActiveWindow : UiScopeActivity
@@ -153,7 +153,7 @@ namespace UiPath.Core.Activities
         protected override Window Pick(NativeActivityContext context) =>
             Desktop.Active ?? throw new InvalidOperationException("Get Active Window: no window is open.");
 
-        protected override void Handing(NativeActivityContext context, Browser browser) => context.SetValue(ApplicationWindow, browser);
+        protected override void HandOut(NativeActivityContext context, Browser browser) => context.SetValue(ApplicationWindow, browser);
     }
 
     public sealed class MaximizeWindow : UiActivity
