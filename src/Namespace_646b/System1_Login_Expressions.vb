@@ -227,55 +227,55 @@ Public Class System1_Login_Expressions
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Never)> _
     Public Function InvokeExpression(ByVal expressionId As Integer, ByVal locations As IList(Of Location)) As Object Implements ICompiledExpressionRoot.InvokeExpression
         If expressionId = 0 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr0Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr0Get()
         ElseIf expressionId = 1 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr1Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr1Get()
         ElseIf expressionId = 2 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
             ' This GetLocation form takes no expression id or root, unlike the cached overload
             ' above.
-            Return typeDc.GetLocation(Of String)(AddressOf typeDc.ValueType___Expr2Get, AddressOf typeDc.ValueType___Expr2Set)
+            Return typedDataContext.GetLocation(Of String)(AddressOf typedDataContext.ValueType___Expr2Get, AddressOf typedDataContext.ValueType___Expr2Set)
         ElseIf expressionId = 3 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
-            Return typeDc.GetLocation(Of System.Security.SecureString)(AddressOf typeDc.ValueType___Expr3Get, AddressOf typeDc.ValueType___Expr3Set)
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
+            Return typedDataContext.GetLocation(Of System.Security.SecureString)(AddressOf typedDataContext.ValueType___Expr3Get, AddressOf typedDataContext.ValueType___Expr3Set)
         ElseIf expressionId = 4 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
-            Return typeDc.GetLocation(Of UiPath.Core.Browser)(AddressOf typeDc.ValueType___Expr4Get, AddressOf typeDc.ValueType___Expr4Set)
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2 = New System1_Login_Expressions_TypedDataContext2(locations, True)
+            Return typedDataContext.GetLocation(Of UiPath.Core.Browser)(AddressOf typedDataContext.ValueType___Expr4Get, AddressOf typedDataContext.ValueType___Expr4Set)
         ElseIf expressionId = 5 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr5Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr5Get()
         ElseIf expressionId = 6 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4 = New System1_Login_Expressions_TypedDataContext4(locations, True)
-            Return typeDc.GetLocation(Of Boolean)(AddressOf typeDc.ValueType___Expr6Get, AddressOf typeDc.ValueType___Expr6Set)
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4 = New System1_Login_Expressions_TypedDataContext4(locations, True)
+            Return typedDataContext.GetLocation(Of Boolean)(AddressOf typedDataContext.ValueType___Expr6Get, AddressOf typedDataContext.ValueType___Expr6Set)
         ElseIf expressionId = 7 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr7Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr7Get()
         ElseIf expressionId = 8 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr8Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr8Get()
         ElseIf expressionId = 9 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr9Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr9Get()
         ElseIf expressionId = 10 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr10Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr10Get()
         ElseIf expressionId = 11 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4 = New System1_Login_Expressions_TypedDataContext4(locations, True)
-            Return typeDc.GetLocation(Of Boolean)(AddressOf typeDc.ValueType___Expr11Get, AddressOf typeDc.ValueType___Expr11Set)
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4 = New System1_Login_Expressions_TypedDataContext4(locations, True)
+            Return typedDataContext.GetLocation(Of Boolean)(AddressOf typedDataContext.ValueType___Expr11Get, AddressOf typedDataContext.ValueType___Expr11Set)
         ElseIf expressionId = 12 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr12Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr12Get()
         ElseIf expressionId = 13 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr13Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext4_ForReadOnly = New System1_Login_Expressions_TypedDataContext4_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr13Get()
         ElseIf expressionId = 14 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr14Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr14Get()
         ElseIf expressionId = 15 Then
-            Dim typeDc As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
-            Return typeDc.ValueType___Expr15Get()
+            Dim typedDataContext As System1_Login_Expressions_TypedDataContext2_ForReadOnly = New System1_Login_Expressions_TypedDataContext2_ForReadOnly(locations, True)
+            Return typedDataContext.ValueType___Expr15Get()
         End If
 
         ' Only reached for an id outside 0 to 15.

@@ -474,8 +474,7 @@ Public Class Process_Expressions
         
         Public Sub New(locations As IList(Of LocationReference), activityContext As ActivityContext,computelocationsOffset as Boolean)
             ' The base is passed false so that it does not compute its own offset from its smaller
-            ' expected count, which would give 10 - 3 = 7 instead of 2. The offset is set once,
-            ' below, and then passed down the chain.
+            ' expected count. The offset is set once, below, and then passed down the chain.
             MyBase.New(locations, activityContext, false)
             If (computelocationsOffset) Then
                 Me.SetLocationsOffset(locations.Count-Process_Expressions.Process_Expressions_TypedDataContext1.expectedLocationsCount)

@@ -355,7 +355,7 @@ Public Class Process_Expressions
                     AndAlso ("ClientID + ""-"" + ClientName+ ""-""+ ClientCountry+ ""-""" = expressionText))  _
                     AndAlso Process_Expressions_TypedDataContext2_ForReadOnly.Validate(locations, true, 0)) Then
             ' The text must equal the workflow expression character for character, including the
-            ' missing spaces before the second and third plus signs. Reformatting that expression
+            ' missing spaces before the third, fourth and fifth plus signs. Reformatting that expression
             ' in the workflow stops this branch from matching.
             expressionId = 12
             Return True
@@ -1386,7 +1386,7 @@ Public Class Process_Expressions
         Friend Function __Expr0GetTree() As System.Linq.Expressions.Expression
             ' The constant is a String boxed as Object because the host asked for an Object result
             ' for this id.
-            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of Object)) = Expression.Lambda(Of System.Func(Of Object))(Expression.Convert(Expression.Constant(CObj("Started Process"),GetType(String)),GetType(Object)))
+            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of Object)) = Expression.Lambda(Of System.Func(Of Object))(Expression.Convert(Expression.Constant("Started Process",GetType(String)),GetType(Object)))
             Return MyBase.RewriteExpressionTree(__exprTree)
         End Function
         
@@ -1394,7 +1394,7 @@ Public Class Process_Expressions
         Public Function __Expr0Get() As Object
             ' Fixed text with no variable read, so the result never depends on the offset or the
             ' location list.
-            Return CObj("Started Process")
+            Return "Started Process"
         End Function
         
         Public Function ValueType___Expr0Get() As Object
@@ -1405,7 +1405,7 @@ Public Class Process_Expressions
         Friend Function __Expr1GetTree() As System.Linq.Expressions.Expression
             ' The tree calls Dictionary.get_Item and then Object.ToString, matching __Expr1Get
             ' step for step. A missing key or a Nothing value fails the same way in both.
-            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Expression.Lambda(Of System.Func(Of String))(Expression.Call(Expression.Call(Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_Config",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),GetType(Global.System.Collections.Generic.Dictionary(Of String, Object)).GetMethod("get_Item",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)),Nothing,New System.Type() {GetType(String)},Nothing),New System.Linq.Expressions.Expression() {Expression.Constant(CObj("System1URL"),GetType(String))}),GetType(Object).GetMethod("ToString",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)),Nothing,New System.Type(-1) {},Nothing),New System.Linq.Expressions.Expression(-1) {}))
+            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Expression.Lambda(Of System.Func(Of String))(Expression.Call(Expression.Call(Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_Config",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),GetType(Global.System.Collections.Generic.Dictionary(Of String, Object)).GetMethod("get_Item",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)),Nothing,New System.Type() {GetType(String)},Nothing),New System.Linq.Expressions.Expression() {Expression.Constant("System1URL",GetType(String))}),GetType(Object).GetMethod("ToString",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)),Nothing,New System.Type(-1) {},Nothing),New System.Linq.Expressions.Expression(-1) {}))
             Return MyBase.RewriteExpressionTree(__exprTree)
         End Function
         
@@ -1459,7 +1459,7 @@ Public Class Process_Expressions
         Friend Function __Expr12GetTree() As System.Linq.Expressions.Expression
             ' The tree joins six parts with String.Concat(String()), which gives the same text as
             ' the nested + in __Expr12Get. Change both together.
-            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Expression.Lambda(Of System.Func(Of String))(Expression.[Call](Nothing,GetType(String).GetMethod("Concat",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.[Static])),Nothing,New System.Type() {GetType(String())},Nothing),New System.Linq.Expressions.Expression() {Expression.NewArrayInit(GetType(String),New System.Linq.Expressions.Expression() {Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientID",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant(CObj("-"),GetType(String)),Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientName",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant(CObj("-"),GetType(String)),Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientCountry",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant(CObj("-"),GetType(String))})}))
+            Dim __exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = Expression.Lambda(Of System.Func(Of String))(Expression.[Call](Nothing,GetType(String).GetMethod("Concat",(System.Reflection.BindingFlags.[Public] Or (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.[Static])),Nothing,New System.Type() {GetType(String())},Nothing),New System.Linq.Expressions.Expression() {Expression.NewArrayInit(GetType(String),New System.Linq.Expressions.Expression() {Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientID",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant("-",GetType(String)),Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientName",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant("-",GetType(String)),Expression.[Property](Expression.Constant(Me,GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly)),GetType(Process_Expressions.Process_Expressions_TypedDataContext2_ForReadOnly).GetMethod("get_ClientCountry",(System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),Nothing,New System.Type(-1) {},Nothing)),Expression.Constant("-",GetType(String))})}))
             Return MyBase.RewriteExpressionTree(__exprTree)
         End Function
         

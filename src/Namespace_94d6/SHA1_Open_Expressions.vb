@@ -338,7 +338,7 @@ Public Class SHA1_Open_Expressions
         Private locationsOffset As Integer
 
         Public Sub New(locations As Collections.Generic.IList(Of Activities.LocationReference), activityContext As Activities.ActivityContext, computelocationsOffset As Boolean)
-            ' Passing False keeps the base from computing its own, smaller offset. The offset is
+            ' Passing False keeps the base from computing its own offset from its smaller expected count. The offset is
             ' set once below and pushed down the chain.
             MyBase.New(locations, activityContext, False)
 

@@ -64,18 +64,16 @@ Public Class System1_UpdateWorkItem_Expressions
             Return CType(compiledDataContextCache(0),System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr0Get
         End If
         If (expressionId = 1) Then
-            Dim compiledDataContextCache(0) As CompiledDataContext
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(0) Is Nothing) Then
                 compiledDataContextCache(0) = New System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(0),System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr1Get
         End If
         If (expressionId = 2) Then
-            Dim compiledDataContextCache(1) As CompiledDataContext
             ' The writable context has its own slot, 1, kept apart from the read-only one in slot
             ' 0 even though both cover the same four arguments.
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext1.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext1.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(1) Is Nothing) Then
                 compiledDataContextCache(1) = New System1_UpdateWorkItem_Expressions_TypedDataContext1(locations, activityContext, true)
             End If
@@ -86,52 +84,46 @@ Public Class System1_UpdateWorkItem_Expressions
             Return dataContext.GetLocation(Of UiPath.Core.Browser)(AddressOf dataContext.ValueType___Expr2Get, AddressOf dataContext.ValueType___Expr2Set, expressionId, Me.rootActivity, activityContext)
         End If
         If (expressionId = 3) Then
-            Dim compiledDataContextCache(0) As CompiledDataContext
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(0) Is Nothing) Then
                 compiledDataContextCache(0) = New System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(0),System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr3Get
         End If
         If (expressionId = 4) Then
-            Dim compiledDataContextCache(2) As CompiledDataContext
             ' Id 4 has slot 2 to itself because only TypedDataContext4_ForReadOnly builds the
             ' update address.
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(2) Is Nothing) Then
                 compiledDataContextCache(2) = New System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(2),System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly).ValueType___Expr4Get
         End If
         If (expressionId = 5) Then
-            Dim compiledDataContextCache(3) As CompiledDataContext
             ' Slot 3 holds the context for the comment, id 5.
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(3) Is Nothing) Then
                 compiledDataContextCache(3) = New System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(3),System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly).ValueType___Expr5Get
         End If
         If (expressionId = 6) Then
-            Dim compiledDataContextCache(4) As CompiledDataContext
             ' Slot 4 holds the context for the status, id 6.
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(4) Is Nothing) Then
                 compiledDataContextCache(4) = New System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(4),System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly).ValueType___Expr6Get
         End If
         If (expressionId = 7) Then
-            Dim compiledDataContextCache(0) As CompiledDataContext
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(0) Is Nothing) Then
                 compiledDataContextCache(0) = New System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, true)
             End If
             Return CType(compiledDataContextCache(0),System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr7Get
         End If
         If (expressionId = 8) Then
-            Dim compiledDataContextCache(0) As CompiledDataContext
-            compiledDataContextCache = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
+            Dim compiledDataContextCache As CompiledDataContext() = System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 5)
             If (compiledDataContextCache(0) Is Nothing) Then
                 compiledDataContextCache(0) = New System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, true)
             End If
@@ -542,7 +534,7 @@ Public Class System1_UpdateWorkItem_Expressions
         ''' tree fails.
         ''' </summary>
         Friend Function __Expr2GetTree() As System.Linq.Expressions.Expression
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.Browser)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1)),CType(GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1).GetMethod("get_io_AcmeBrowser", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),System.Reflection.MethodInfo)), New System.Linq.Expressions.ParameterExpression(-1) {  })
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.Browser)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1)),GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1).GetMethod("get_io_AcmeBrowser", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing)), New System.Linq.Expressions.ParameterExpression(-1) {  })
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         
@@ -729,7 +721,7 @@ Public Class System1_UpdateWorkItem_Expressions
         End Function
         
         Friend Function __Expr3GetTree() As System.Linq.Expressions.Expression
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.Browser)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly)),CType(GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_io_AcmeBrowser", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),System.Reflection.MethodInfo)), New System.Linq.Expressions.ParameterExpression(-1) {  })
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.Browser)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly)),GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_io_AcmeBrowser", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing)), New System.Linq.Expressions.ParameterExpression(-1) {  })
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         
@@ -1193,7 +1185,7 @@ Public Class System1_UpdateWorkItem_Expressions
             ' in_WIID is reached by reflection on TypedDataContext1_ForReadOnly, where the field
             ' is declared, using NonPublic and Instance flags. String.Concat must resolve with
             ' exactly two String parameters.
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.Call(Nothing,CType(GetType(String).GetMethod("Concat", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {GetType(String), GetType(String)},Nothing),System.Reflection.MethodInfo),New System.Linq.Expressions.Expression() {System.Linq.Expressions.Expression.Constant("https://acme-test.uipath.com/work-items/update/", GetType(String)), System.Linq.Expressions.Expression.Call(System.Linq.Expressions.Expression.Field(System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly)),CType(GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetField("in_WIID", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance),System.Reflection.FieldInfo)),CType(GetType(Integer).GetMethod("ToString", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),System.Reflection.MethodInfo),New System.Linq.Expressions.Expression(-1) {})}), New System.Linq.Expressions.ParameterExpression(-1) {  })
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.Call(Nothing,GetType(String).GetMethod("Concat", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {GetType(String), GetType(String)},Nothing),New System.Linq.Expressions.Expression() {System.Linq.Expressions.Expression.Constant("https://acme-test.uipath.com/work-items/update/", GetType(String)), System.Linq.Expressions.Expression.Call(System.Linq.Expressions.Expression.Field(System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext4_ForReadOnly)),GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetField("in_WIID", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)),GetType(Integer).GetMethod("ToString", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),New System.Linq.Expressions.Expression(-1) {})}), New System.Linq.Expressions.ParameterExpression(-1) {  })
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         
@@ -1343,7 +1335,7 @@ Public Class System1_UpdateWorkItem_Expressions
         End Sub
         
         Friend Function __Expr5GetTree() As System.Linq.Expressions.Expression
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly)),CType(GetType(System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly).GetMethod("get_in_Comment", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),System.Reflection.MethodInfo)), New System.Linq.Expressions.ParameterExpression(-1) {  })
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly)),GetType(System1_UpdateWorkItem_Expressions_TypedDataContext5_ForReadOnly).GetMethod("get_in_Comment", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing)), New System.Linq.Expressions.ParameterExpression(-1) {  })
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         
@@ -1605,7 +1597,7 @@ Public Class System1_UpdateWorkItem_Expressions
         Friend Function __Expr6GetTree() As System.Linq.Expressions.Expression
             ' get_in_Status is looked up on TypedDataContext1_ForReadOnly, where the property is
             ' declared. A rename there must be matched in this string.
-            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly)),CType(GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_Status", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing),System.Reflection.MethodInfo)), New System.Linq.Expressions.ParameterExpression(-1) {  })
+            Dim exprTree As System.Linq.Expressions.Expression(Of System.Func(Of String)) = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of String))(System.Linq.Expressions.Expression.[Property](System.Linq.Expressions.Expression.Constant(Me,GetType(System1_UpdateWorkItem_Expressions_TypedDataContext7_ForReadOnly)),GetType(System1_UpdateWorkItem_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_Status", System.Reflection.BindingFlags.NonPublic Or (System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public),Nothing,New System.Type() {  },Nothing)), New System.Linq.Expressions.ParameterExpression(-1) {  })
             Return MyBase.RewriteExpressionTree(exprTree)
         End Function
         

@@ -63,25 +63,25 @@ Namespace Namespace_dbfb
                 ' Asks for a cache of one compiled context for this activity context. Slot 0 is
                 ' filled only on first use, so later calls with the same context reuse it and do
                 ' not recompute the offset.
-                Dim array_cdc = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If array_cdc(0) Is Nothing Then
-                    array_cdc(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContexts = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContexts(0) Is Nothing Then
+                    compiledDataContexts(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(array_cdc(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr0Get()
+                Return CType(compiledDataContexts(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr0Get()
 
             ElseIf expressionId = 1 Then
-                Dim array_cdc = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If array_cdc(0) Is Nothing Then
-                    array_cdc(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContexts = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContexts(0) Is Nothing Then
+                    compiledDataContexts(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(array_cdc(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr1Get()
+                Return CType(compiledDataContexts(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr1Get()
 
             ElseIf expressionId = 2 Then
-                Dim array_cdc = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If array_cdc(0) Is Nothing Then
-                    array_cdc(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContexts = SendEmail_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContexts(0) Is Nothing Then
+                    compiledDataContexts(0) = New SendEmail_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(array_cdc(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr2Get()
+                Return CType(compiledDataContexts(0), SendEmail_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr2Get()
 
             Else
                 ' Unknown ids yield Nothing instead of throwing.

@@ -254,9 +254,9 @@ Public Class SHA1_ProcessHash_Expressions
             Dim exprTree As Expression = Nothing
             Dim targetExpr As System.Linq.Expressions.Expression = Nothing
             targetExpr = System.Linq.Expressions.Expression.Constant(Me)
-            Dim tempFieldExpression As System.Linq.Expressions.MemberExpression
-            tempFieldExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1).GetMethod("get_io_SHABrowser", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
-            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(tempFieldExpression)
+            Dim propertyExpression As System.Linq.Expressions.MemberExpression
+            propertyExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1).GetMethod("get_io_SHABrowser", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
+            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(propertyExpression)
             Return RewriteExpressionTree(exprTree)
         End Function
 
@@ -423,11 +423,11 @@ Public Class SHA1_ProcessHash_Expressions
             Dim exprTree As Expression = Nothing
             Dim targetExpr As System.Linq.Expressions.Expression = Nothing
             targetExpr = System.Linq.Expressions.Expression.Constant(Me)
-            Dim tempFieldExpression As System.Linq.Expressions.MemberExpression
+            Dim propertyExpression As System.Linq.Expressions.MemberExpression
             ' The getter is looked up on this read-only class, which declares its own
             ' io_SHABrowser.
-            tempFieldExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_io_SHABrowser", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
-            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(tempFieldExpression)
+            propertyExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_io_SHABrowser", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
+            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of UiPath.Core.Browser))(propertyExpression)
             Return RewriteExpressionTree(exprTree)
         End Function
 
@@ -535,7 +535,7 @@ Public Class SHA1_ProcessHash_Expressions
 
         Protected Property ContextTarget() As System.Object
             Get
-                Return CType(Me.GetVariableValue(3 + locationsOffset), System.Object)
+                Return Me.GetVariableValue(3 + locationsOffset)
             End Get
             Set(ByVal value As System.Object)
                 Me.SetVariableValue(3 + locationsOffset, value)
@@ -557,11 +557,11 @@ Public Class SHA1_ProcessHash_Expressions
             Dim exprTree As Expression = Nothing
             Dim targetExpr As System.Linq.Expressions.Expression = Nothing
             targetExpr = System.Linq.Expressions.Expression.Constant(Me)
-            Dim tempFieldExpression As System.Linq.Expressions.MemberExpression
+            Dim propertyExpression As System.Linq.Expressions.MemberExpression
             ' The getter comes from TypedDataContext1, which declares out_HashResult. Me is a
             ' TypedDataContext2 and inherits it.
-            tempFieldExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1).GetMethod("get_out_HashResult", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
-            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of System.String))(tempFieldExpression)
+            propertyExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1).GetMethod("get_out_HashResult", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
+            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of System.String))(propertyExpression)
             Return RewriteExpressionTree(exprTree)
         End Function
 
@@ -637,7 +637,7 @@ Public Class SHA1_ProcessHash_Expressions
 
         Protected ReadOnly Property ContextTarget() As System.Object
             Get
-                Return CType(Me.GetVariableValue(3 + locationsOffset), System.Object)
+                Return Me.GetVariableValue(3 + locationsOffset)
             End Get
         End Property
 
@@ -656,11 +656,11 @@ Public Class SHA1_ProcessHash_Expressions
             Dim exprTree As Expression = Nothing
             Dim targetExpr As System.Linq.Expressions.Expression = Nothing
             targetExpr = System.Linq.Expressions.Expression.Constant(Me)
-            Dim tempFieldExpression As System.Linq.Expressions.MemberExpression
+            Dim propertyExpression As System.Linq.Expressions.MemberExpression
             ' in_HashFormula is declared on TypedDataContext1_ForReadOnly, so the getter is looked
             ' up there.
-            tempFieldExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_HashFormula", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
-            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of System.String))(tempFieldExpression)
+            propertyExpression = System.Linq.Expressions.Expression.Property(targetExpr, GetType(SHA1_ProcessHash_Expressions_TypedDataContext1_ForReadOnly).GetMethod("get_in_HashFormula", (System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance), Nothing, System.Type.EmptyTypes, Nothing))
+            exprTree = System.Linq.Expressions.Expression.Lambda(Of System.Func(Of System.String))(propertyExpression)
             Return RewriteExpressionTree(exprTree)
         End Function
 

@@ -596,7 +596,7 @@ Namespace Namespace_eed0
 
             Protected Property ContextTarget() As System.Object
                 Get
-                    Return CType(Me.GetVariableValue(4 + Me.locationsOffset), System.Object)
+                    Return Me.GetVariableValue(4 + Me.locationsOffset)
                 End Get
                 Set(ByVal value As System.Object)
                     Me.SetVariableValue(4 + Me.locationsOffset, value)
@@ -657,7 +657,7 @@ Namespace Namespace_eed0
 
             Protected ReadOnly Property ContextTarget() As System.Object
                 Get
-                    Return CType(Me.GetVariableValue(4 + Me.locationsOffset), System.Object)
+                    Return Me.GetVariableValue(4 + Me.locationsOffset)
                 End Get
             End Property
 

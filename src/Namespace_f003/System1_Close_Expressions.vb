@@ -62,34 +62,34 @@ Namespace Namespace_f003
                 ' The last argument, 1, asks for a cache with a single slot. All four ids share
                 ' slot 0, so one typed context serves every expression within the same activity
                 ' context.
-                Dim compiledDataContext = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                Dim compiledDataContextCache = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
                 ' An empty slot means this activity context has not evaluated anything yet.
                 ' Passing True computes the locations offset as the context is created.
-                If compiledDataContext(0) Is Nothing Then
-                    compiledDataContext(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                If compiledDataContextCache(0) Is Nothing Then
+                    compiledDataContextCache(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(compiledDataContext(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr0Get()
+                Return CType(compiledDataContextCache(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr0Get()
 
             ElseIf expressionId = 1 Then
-                Dim compiledDataContext = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If compiledDataContext(0) Is Nothing Then
-                    compiledDataContext(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContextCache = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContextCache(0) Is Nothing Then
+                    compiledDataContextCache(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(compiledDataContext(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr1Get()
+                Return CType(compiledDataContextCache(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr1Get()
 
             ElseIf expressionId = 2 Then
-                Dim compiledDataContext = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If compiledDataContext(0) Is Nothing Then
-                    compiledDataContext(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContextCache = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContextCache(0) Is Nothing Then
+                    compiledDataContextCache(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(compiledDataContext(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr2Get()
+                Return CType(compiledDataContextCache(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr2Get()
 
             ElseIf expressionId = 3 Then
-                Dim compiledDataContext = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
-                If compiledDataContext(0) Is Nothing Then
-                    compiledDataContext(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
+                Dim compiledDataContextCache = System1_Close_Expressions_TypedDataContext1_ForReadOnly.GetCompiledDataContextCacheHelper(dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 1)
+                If compiledDataContextCache(0) Is Nothing Then
+                    compiledDataContextCache(0) = New System1_Close_Expressions_TypedDataContext1_ForReadOnly(locations, activityContext, True)
                 End If
-                Return CType(compiledDataContext(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr3Get()
+                Return CType(compiledDataContextCache(0), System1_Close_Expressions_TypedDataContext1_ForReadOnly).ValueType___Expr3Get()
 
             Else
                 ' An id outside 0 to 3 yields Nothing rather than an exception.
@@ -275,8 +275,7 @@ Namespace Namespace_f003
                 End If
 
                 ' This level declares no variables, so the expected count is 0.
-                Const locationCount = 0
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 0
                 Return True
             End Function
         End Class
@@ -330,8 +329,7 @@ Namespace Namespace_f003
                     Return False
                 End If
 
-                Const locationCount = 0
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 0
                 Return True
             End Function
         End Class
@@ -389,8 +387,7 @@ Namespace Namespace_f003
                     Return False
                 End If
 
-                Const locationCount = 0
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 0
                 ' Passing False makes the base skip its own count check and use the offset given
                 ' here.
                 If Not System1_Close_Expressions_TypedDataContext0.Validate(locationReferences, False, offset) Then
@@ -514,8 +511,7 @@ Namespace Namespace_f003
                     Return False
                 End If
 
-                Const locationCount = 0
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 0
                 ' Passing False lets the base accept the offset as given, without checking the
                 ' count again.
                 If Not System1_Close_Expressions_TypedDataContext0_ForReadOnly.Validate(locationReferences, False, offset) Then
@@ -592,8 +588,7 @@ Namespace Namespace_f003
                     offset = locationReferences.Count - 1
                 End If
 
-                Const locationCount = 1
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 1
                 ' Both the name and the exact type must match. A ContextTarget typed as anything
                 ' other than Object is rejected.
                 If Not (locationReferences(offset + 0).Name = "ContextTarget" AndAlso locationReferences(offset + 0).Type Is GetType(Object)) Then
@@ -667,8 +662,7 @@ Namespace Namespace_f003
                     offset = locationReferences.Count - 1
                 End If
 
-                Const locationCount = 1
-                expectedLocationsCount = locationCount
+                expectedLocationsCount = 1
                 ' The name and type must match exactly, the same rule as in the writable class.
                 If Not (locationReferences(offset + 0).Name = "ContextTarget" AndAlso locationReferences(offset + 0).Type Is GetType(Object)) Then
                     Return False
