@@ -496,7 +496,7 @@ Partial Public Class Main_Expressions
             Get
                 ' Worked example: with 5 locations and an expected count of 2, the offset is 3, so
                 ' the folder is read from slot 3 and the name from slot 4. A Nothing value casts
-                ' to Nothing. A non-string value throws InvalidCastException.
+                ' to Nothing. A value that does not convert to String throws InvalidCastException.
                 Return CType(Me.GetVariableValue(0 + Me.locationsOffset), String)
             End Get
             Set(value As String)
@@ -734,8 +734,7 @@ Partial Public Class Main_Expressions
 
         Protected Property BusinessException As UiPath.Core.BusinessRuleException
             Get
-                ' Typed as BusinessRuleException, so assigning any other exception type fails at
-                ' compile time.
+                ' Typed as BusinessRuleException: a value of another exception type fails the cast.
                 Return CType(Me.GetVariableValue(4 + Me.locationsOffset), UiPath.Core.BusinessRuleException)
             End Get
             Set(value As UiPath.Core.BusinessRuleException)

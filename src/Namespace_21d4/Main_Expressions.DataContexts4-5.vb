@@ -49,8 +49,8 @@ Partial Public Class Main_Expressions
     ''' returns is used.
     ''' </summary>
     Friend Function __Expr0GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Boolean)) = Function() Me.ShouldStop
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Boolean)) = Function() Me.ShouldStop
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     ''' <summary>
     ''' DebuggerHidden makes the debugger step over this accessor.
@@ -77,8 +77,8 @@ Partial Public Class Main_Expressions
     Friend Function __Expr4GetTree() As Expression
       ' Expr4, Expr10 and Expr17 all bind TransactionItem. Each expression in the workflow gets
       ' its own accessor.
-      Dim returnValue As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr4Get() As DataRow
       Return TransactionItem
@@ -96,8 +96,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr5GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of String)) = Function() Me.TransactionField2
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of String)) = Function() Me.TransactionField2
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr5Get() As String
       Return TransactionField2
@@ -115,8 +115,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr6GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of String)) = Function() Me.TransactionField1
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of String)) = Function() Me.TransactionField1
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr6Get() As String
       Return TransactionField1
@@ -134,8 +134,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr7GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of String)) = Function() Me.TransactionID
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of String)) = Function() Me.TransactionID
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr7Get() As String
       Return TransactionID
@@ -153,8 +153,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr8GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of DataTable)) = Function() Me.dt_TransactionData
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataTable)) = Function() Me.dt_TransactionData
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr8Get() As DataTable
       Return dt_TransactionData
@@ -172,8 +172,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr10GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr10Get() As DataRow
       Return TransactionItem
@@ -191,8 +191,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     Friend Function __Expr14GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Integer)) = Function() TransactionNumber
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Integer)) = Function() TransactionNumber
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr14Get() As Integer
       Return TransactionNumber
@@ -210,8 +210,8 @@ Partial Public Class Main_Expressions
       SetValueTypeValues()
     End Sub
     ''' <summary>
-    ''' This hides the base member, so reads and writes in this class use this cached copy and not a
-    ''' direct location access.
+    ''' A cached copy of the Boolean location ShouldStop: reads and writes in this class use it and
+    ''' not a direct location access.
     ''' </summary>
     Protected Shadows ShouldStop As Boolean
     ''' <summary>
@@ -295,8 +295,8 @@ Partial Public Class Main_Expressions
     ''' This is the read-only counterpart of Expr0, so it has no setter.
     ''' </summary>
     Friend Function __Expr1GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Boolean)) = Function() Me.ShouldStop
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Boolean)) = Function() Me.ShouldStop
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr1Get() As Boolean
       Return ShouldStop
@@ -306,11 +306,11 @@ Partial Public Class Main_Expressions
       Return Me.__Expr1Get
     End Function
     ''' <summary>
-    ''' The message is typed as Object, so the text is handed back boxed as a reference.
+    ''' The message is typed as Object, so the text is handed back as an Object.
     ''' </summary>
     Friend Function __Expr2GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Object)) = Function() "Stop process requested."
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Object)) = Function() "Stop process requested."
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr2Get() As Object
       Return "Stop process requested."
@@ -321,8 +321,8 @@ Partial Public Class Main_Expressions
     End Function
     Friend Function __Expr3GetTree() As Expression
       ' This always yields no row.
-      Dim returnValue As Expression(Of Func(Of DataRow)) = Function() Nothing
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataRow)) = Function() Nothing
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr3Get() As DataRow
       Return Nothing
@@ -333,8 +333,8 @@ Partial Public Class Main_Expressions
     End Function
     Friend Function __Expr9GetTree() As Expression
       ' Only a getter exists, so expressions here can read the work-item list but not replace it.
-      Dim returnValue As Expression(Of Func(Of DataRow())) = Function() Me.WIList
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataRow())) = Function() Me.WIList
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr9Get() As DataRow()
       Return WIList
@@ -344,8 +344,8 @@ Partial Public Class Main_Expressions
       Return Me.__Expr9Get
     End Function
     Friend Function __Expr11GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Integer)) = Function() TransactionNumber
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Integer)) = Function() TransactionNumber
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr11Get() As Integer
       Return TransactionNumber
@@ -355,8 +355,8 @@ Partial Public Class Main_Expressions
       Return Me.__Expr11Get
     End Function
     Friend Function __Expr12GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of Dictionary(Of String, Object))) = Function() Me.Config
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Dictionary(Of String, Object))) = Function() Me.Config
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr12Get() As Dictionary(Of String, Object)
       Return Config
@@ -369,8 +369,8 @@ Partial Public Class Main_Expressions
       ' TransactionNumber is only read here, not stored. For example, 3 gives 4. At
       ' Integer.MaxValue the addition throws OverflowException, because Visual Basic checks
       ' integer overflow by default.
-      Dim returnValue As Expression(Of Func(Of Integer)) = Function() (TransactionNumber + 1)
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of Integer)) = Function() (TransactionNumber + 1)
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr13Get() As Integer
       Return (TransactionNumber + 1)
@@ -457,8 +457,8 @@ Partial Public Class Main_Expressions
       End Set
     End Property
     Friend Function __Expr17GetTree() As Expression
-      Dim returnValue As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
-      Return MyBase.RewriteExpressionTree(returnValue)
+      Dim expressionTree As Expression(Of Func(Of DataRow)) = Function() Me.TransactionItem
+      Return MyBase.RewriteExpressionTree(expressionTree)
     End Function
     <DebuggerHidden()> Public Function __Expr17Get() As DataRow
       Return TransactionItem

@@ -45,11 +45,11 @@ Partial Public Class Main_Expressions
             ' "Timeout" and Source "App" give "T4. Timeout at Source: App". A missing key throws
             ' KeyNotFoundException. A Nothing config value or a Nothing Exception throws
             ' NullReferenceException. A Nothing Source adds nothing after "at Source: ".
-            Return CType((((((Me.Config.Item("LogMessage_GetTransactionDataError").ToString + Me.TransactionNumber.ToString) _
+            Return (((((Me.Config.Item("LogMessage_GetTransactionDataError").ToString + Me.TransactionNumber.ToString) _
                         + ". ") _
                         + Me.Exception.Message) _
                         + " at Source: ") _
-                        + Me.Exception.Source),Object)
+                        + Me.Exception.Source)
         End Function
         
         ''' <summary>
@@ -72,9 +72,8 @@ Partial Public Class Main_Expressions
         
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr16Get() As System.Data.DataRow
-            ' Always yields Nothing, typed as DataRow, so the result can be assigned to a DataRow
-            ' location without conversion.
-            Return CType(Nothing,System.Data.DataRow)
+            ' Always yields Nothing.
+            Return Nothing
         End Function
         
         Public Function ValueType___Expr16Get() As System.Data.DataRow
@@ -185,8 +184,7 @@ Partial Public Class Main_Expressions
         End Sub
         
         ''' <summary>
-        ''' The order is load, assign, then write back. If the assignment came after
-        ''' SetValueTypeValues, it would not be part of the write-back.
+        ''' The order is load, assign, then write back.
         ''' </summary>
         Public Sub ValueType___Expr23Set(ByVal value As UiPath.Core.BusinessRuleException)
             Me.GetValueTypeValues
@@ -360,9 +358,8 @@ Partial Public Class Main_Expressions
         
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr22Get() As UiPath.Core.BusinessRuleException
-            ' Always yields Nothing, typed as BusinessRuleException, so it can be assigned to a
-            ' BusinessRuleException location without conversion.
-            Return CType(Nothing,UiPath.Core.BusinessRuleException)
+            ' Always yields Nothing.
+            Return Nothing
         End Function
         
         Public Function ValueType___Expr22Get() As UiPath.Core.BusinessRuleException
@@ -497,9 +494,8 @@ Partial Public Class Main_Expressions
         
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr32Get() As System.Exception
-            ' Always yields Nothing, typed as System.Exception, so it can be assigned to an
-            ' Exception location without conversion.
-            Return CType(Nothing,System.Exception)
+            ' Always yields Nothing.
+            Return Nothing
         End Function
         
         Public Function ValueType___Expr32Get() As System.Exception

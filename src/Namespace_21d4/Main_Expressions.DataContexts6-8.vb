@@ -13,7 +13,7 @@ Partial Public Class Main_Expressions
         Shared Shadows expectedLocationsCount As Integer
         Friend Function __Expr35GetTree() As System.Linq.Expressions.Expression
             ' The tree always evaluates to Nothing.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Data.DataRow)) = Function() Nothing
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Data.DataRow)) = Function() Nothing
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -27,7 +27,7 @@ Partial Public Class Main_Expressions
             Return __Expr35Get()
         End Function
         Friend Function __Expr37GetTree() As System.Linq.Expressions.Expression
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.String)) = Function() Me.TransactionID
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.String)) = Function() Me.TransactionID
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -41,7 +41,7 @@ Partial Public Class Main_Expressions
         End Function
         Friend Function __Expr38GetTree() As System.Linq.Expressions.Expression
             ' The tree always evaluates to a Nothing BusinessRuleException.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of UiPath.Core.BusinessRuleException)) = Function() Nothing
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.BusinessRuleException)) = Function() Nothing
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -53,25 +53,24 @@ Partial Public Class Main_Expressions
             Return __Expr38Get()
         End Function
         Friend Function __Expr66GetTree() As System.Linq.Expressions.Expression
-            ' Casting to Object makes IsNot a plain reference test against Nothing.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Boolean)) = Function() DirectCast(Me.SystemException, Object) IsNot Nothing
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Boolean)) = Function() Me.SystemException IsNot Nothing
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr66Get() As System.Boolean
-            Return DirectCast(Me.SystemException, Object) IsNot Nothing
+            Return Me.SystemException IsNot Nothing
         End Function
         Public Function ValueType___Expr66Get() As System.Boolean
             MyBase.GetValueTypeValues()
             Return __Expr66Get()
         End Function
         Friend Function __Expr67GetTree() As System.Linq.Expressions.Expression
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Boolean)) = Function() DirectCast(Me.BusinessException, Object) IsNot Nothing
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Boolean)) = Function() Me.BusinessException IsNot Nothing
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr67Get() As System.Boolean
-            Return DirectCast(Me.BusinessException, Object) IsNot Nothing
+            Return Me.BusinessException IsNot Nothing
         End Function
         Public Function ValueType___Expr67Get() As System.Boolean
             MyBase.GetValueTypeValues()
@@ -80,13 +79,13 @@ Partial Public Class Main_Expressions
         Friend Function __Expr68GetTree() As System.Linq.Expressions.Expression
             ' The result is True only when neither exception variable is set. And evaluates both
             ' operands, which is harmless here because both are null tests.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Boolean)) = Function() DirectCast(Me.SystemException, Object) Is Nothing And DirectCast(Me.BusinessException, Object) Is Nothing
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Boolean)) = Function() Me.SystemException Is Nothing And Me.BusinessException Is Nothing
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
         Public Function __Expr68Get() As System.Boolean
             ' Must stay identical to the tree in __Expr68GetTree.
-            Return DirectCast(Me.SystemException, Object) Is Nothing And DirectCast(Me.BusinessException, Object) Is Nothing
+            Return Me.SystemException Is Nothing And Me.BusinessException Is Nothing
         End Function
         Public Function ValueType___Expr68Get() As System.Boolean
             MyBase.GetValueTypeValues()
@@ -231,7 +230,7 @@ Partial Public Class Main_Expressions
         Friend Function __Expr39GetTree() As System.Linq.Expressions.Expression
             ' The expression tree and __Expr39Get must build the same string. It reads Message and
             ' Source directly, so exception must not be Nothing when it is evaluated.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Object)) = Function() CObj((((("SetTransactionStatus.xaml failed: " & Me.exception.Message) & " at Source: ") & Me.exception.Source)))
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Object)) = Function() ((("SetTransactionStatus.xaml failed: " & Me.exception.Message) & " at Source: ") & Me.exception.Source)
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -292,8 +291,7 @@ Partial Public Class Main_Expressions
         End Sub
 
         ''' <summary>
-        ''' This property hides the inherited Exception name. Slot 17 here holds a
-        ''' BusinessRuleException, not a System.Exception.
+        ''' Slot 17 here holds a BusinessRuleException, not a System.Exception.
         ''' </summary>
         Protected Overloads Property Exception() As UiPath.Core.BusinessRuleException
             Get
@@ -314,7 +312,7 @@ Partial Public Class Main_Expressions
         Friend Function __Expr41GetTree() As System.Linq.Expressions.Expression
             ' Writable counterpart for BusinessException. The paired setter lets an activity
             ' assign it through this context.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of UiPath.Core.BusinessRuleException)) = Function() Me.BusinessException
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of UiPath.Core.BusinessRuleException)) = Function() Me.BusinessException
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -340,7 +338,7 @@ Partial Public Class Main_Expressions
         End Sub
         Friend Function __Expr44GetTree() As System.Linq.Expressions.Expression
             ' RetryNumber can be read and written from this scope.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.RetryNumber
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.RetryNumber
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -363,7 +361,7 @@ Partial Public Class Main_Expressions
         Friend Function __Expr46GetTree() As System.Linq.Expressions.Expression
             ' ConsecutiveSystemExceptions can be read and written here. The setter follows the
             ' same load, assign and store order.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.ConsecutiveSystemExceptions
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.ConsecutiveSystemExceptions
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _
@@ -385,7 +383,7 @@ Partial Public Class Main_Expressions
         End Sub
         Friend Function __Expr49GetTree() As System.Linq.Expressions.Expression
             ' TransactionNumber can be read and written here.
-            Dim expr As system.linq.expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.TransactionNumber
+            Dim expr As System.Linq.Expressions.Expression(Of System.Func(Of System.Int32)) = Function() Me.TransactionNumber
             Return MyBase.RewriteExpressionTree(expr)
         End Function
         <System.Diagnostics.DebuggerHiddenAttribute()>  _

@@ -460,9 +460,7 @@ Partial Public Class Main_Expressions
         End Sub
         
         ''' <summary>
-        ''' Value-type locations are read before the set and written back after it. Leaving out
-        ''' SetValueTypeValues would keep the new value only in this context and not in the workflow
-        ''' location.
+        ''' Value-type locations are read before the set and written back after it.
         ''' </summary>
         Public Sub ValueType___Expr54Set(ByVal value As System.Exception)
             Me.GetValueTypeValues

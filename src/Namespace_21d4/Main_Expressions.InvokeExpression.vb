@@ -644,7 +644,7 @@ Partial Public Class Main_Expressions
                 Return .ValueType___Expr65Get()
             End With
         ElseIf (expressionId = 66) Then
-            ' Ids 66 to 68 go back to slot 5 after 13 ids on other slots. If an earlier id
+            ' Ids 66 to 68 go back to slot 5 after ids 39 to 65 on other slots. If an earlier id
             ' already filled slot 5 in this cache array, that instance is reused here rather
             ' than rebuilt.
             Dim cacheResult() As System.Activities.XamlIntegration.CompiledDataContext = Namespace_21d4.Main_Expressions.Main_Expressions_TypedDataContext6_ForReadOnly.GetCompiledDataContextCacheHelper(Me.dataContextActivities, activityContext, Me.rootActivity, Me.forImplementation, 20)

@@ -592,8 +592,7 @@ Partial Public Class Main_Expressions
             return true
         End If
         ' Reads the primary screen's bounds through Windows Forms, for example "The primary
-        ' screen resolution is: 1920 x 1080". The Width and Height parentheses group only the
-        ' ToString calls; the + joins strings.
+        ' screen resolution is: 1920 x 1080".
         If (((Not (isReference) _
                     AndAlso (type Is GetType(Object))) _
                     AndAlso (expressionText = """The primary screen resolution is: ""+Screen.PrimaryScreen.Bounds.Width.ToString+"" x ""+ S"& _ 
