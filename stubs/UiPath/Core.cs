@@ -15,7 +15,6 @@ namespace UiPath.Core
 
     public enum BrowserType
     {
-        // The workflows store Edge also as the raw value 6 ((BrowserType)6).
         Edge = 6
     }
 

@@ -75,11 +75,10 @@ namespace Advanced_Project.Framework
             // The activity tree is built lazily through this delegate, so GetImplementation runs
             // when the runtime asks for the implementation, not in the constructor.
             this.Implementation = this.GetImplementation;
-            Namespace_7bc2.Process_Expressions __process_expressions = new Namespace_7bc2.Process_Expressions(this);
             // The expression root must be set on this same instance, or the text expressions
             // inside the tree (such as in_Config("System1_URL").ToString) have no compiled code to
             // run against.
-            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, __process_expressions);
+            System.Activities.Expressions.CompiledExpressionInvoker.SetCompiledExpressionRootForImplementation(this, new Namespace_7bc2.Process_Expressions(this));
         }
         
         /// <summary>
@@ -112,23 +111,23 @@ namespace Advanced_Project.Framework
                 Name = @"HashResult", 
                 Modifiers = System.Activities.VariableModifiers.None}
             ;
-            // The screenshot value on the following line is only an informative reference; the
+            // The screenshot value below is only an informative reference; the
             // selector is what actually finds the window.
-            string ActivateActivate1_target_GUID = "f0e50e53-75b8-4a88-8a48-5915c5de0ddd";
-            string ActivateActivate1_target_Screenshot = "9f40b28b2e7fa46b216a55b3903b671a";
+            string activate1Target_GUID = "f0e50e53-75b8-4a88-8a48-5915c5de0ddd";
+            string activate1Target_Screenshot = "9f40b28b2e7fa46b216a55b3903b671a";
             // Matches the Edge window whose title starts with "SHA1", down to its inner render
             // window; if the tab title changes, the Activate step cannot find it.
-            string ActivateActivate1_target_Selector = @"<wnd app='msedge.exe' cls='Chrome_WidgetWin_1' title='SHA1*' /><wnd cls='Intermediate D3D Window' />";
+            string activate1Target_Selector = @"<wnd app='msedge.exe' cls='Chrome_WidgetWin_1' title='SHA1*' /><wnd cls='Intermediate D3D Window' />";
             // The GUID text goes through the type converter to become a Guid; a malformed string
             // here throws while the tree is being built. Timeout and wait mode are left unset, so
             // the activity defaults apply.
-            UiPath.Core.Activities.Target ActivateActivate1_target = new UiPath.Core.Activities.Target{ Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom(ActivateActivate1_target_GUID), InformativeScreenshot = ActivateActivate1_target_Screenshot, Selector = new System.Activities.InArgument<string>{ Expression = new System.Activities.Expressions.Literal<string>{ Value = ActivateActivate1_target_Selector, DisplayName = "Literal<String>" } } , TimeoutMS = new System.Activities.InArgument<int>{ Expression = null } , WaitForReady = new System.Activities.InArgument<UiPath.Core.WaitForReady>{ Expression = null } }; 
-            string ActivateActivate2_target_GUID = "5f114471-e662-433a-b883-ea5b58a85704";
-            string ActivateActivate2_target_Screenshot = "facf9c11067b4b4ea3274dbc378a60d5";
+            UiPath.Core.Activities.Target activate1Target = new UiPath.Core.Activities.Target{ Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom(activate1Target_GUID), InformativeScreenshot = activate1Target_Screenshot, Selector = new System.Activities.InArgument<string>{ Expression = new System.Activities.Expressions.Literal<string>{ Value = activate1Target_Selector, DisplayName = "Literal<String>" } } , TimeoutMS = new System.Activities.InArgument<int>{ Expression = null } , WaitForReady = new System.Activities.InArgument<UiPath.Core.WaitForReady>{ Expression = null } }; 
+            string activate2Target_GUID = "5f114471-e662-433a-b883-ea5b58a85704";
+            string activate2Target_Screenshot = "facf9c11067b4b4ea3274dbc378a60d5";
             // Matches the Edge window whose title starts with "ACME System 1"; this is the window
             // brought back to front before the work item is updated.
-            string ActivateActivate2_target_Selector = @"<wnd app='msedge.exe' cls='Chrome_WidgetWin_1' title='ACME System 1*' />";
-            UiPath.Core.Activities.Target ActivateActivate2_target = new UiPath.Core.Activities.Target{ Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom(ActivateActivate2_target_GUID), InformativeScreenshot = ActivateActivate2_target_Screenshot, Selector = new System.Activities.InArgument<string>{ Expression = new System.Activities.Expressions.Literal<string>{ Value = ActivateActivate2_target_Selector, DisplayName = "Literal<String>" } } , TimeoutMS = new System.Activities.InArgument<int>{ Expression = null } , WaitForReady = new System.Activities.InArgument<UiPath.Core.WaitForReady>{ Expression = null } }; 
+            string activate2Target_Selector = @"<wnd app='msedge.exe' cls='Chrome_WidgetWin_1' title='ACME System 1*' />";
+            UiPath.Core.Activities.Target activate2Target = new UiPath.Core.Activities.Target{ Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom(activate2Target_GUID), InformativeScreenshot = activate2Target_Screenshot, Selector = new System.Activities.InArgument<string>{ Expression = new System.Activities.Expressions.Literal<string>{ Value = activate2Target_Selector, DisplayName = "Literal<String>" } } , TimeoutMS = new System.Activities.InArgument<int>{ Expression = null } , WaitForReady = new System.Activities.InArgument<UiPath.Core.WaitForReady>{ Expression = null } }; 
             
             #line 31 "Process.xaml"
             // The steps run strictly in order because each one depends on the screen or variables
@@ -168,7 +167,7 @@ namespace Advanced_Project.Framework
                     Level = null, 
                     UnSafe = false, 
                     DisplayName = "System1\\System1_ExtractClientInformation.xaml - Invoke Workflow File"}, "InvokeWorkflowFile_6"), Init(new UiPath.Core.Activities.Activate{
-                    Target = ActivateActivate1_target, 
+                    Target = activate1Target, 
                     DelayBefore = null, 
                     DelayMS = null, 
                     ContinueOnError = null, 
@@ -185,7 +184,7 @@ namespace Advanced_Project.Framework
                     Level = null, 
                     UnSafe = false, 
                     DisplayName = "SHA1\\SHA1_ProcessHash.xaml - Invoke Workflow File"}, "InvokeWorkflowFile_1"), Init(new UiPath.Core.Activities.Activate{
-                    Target = ActivateActivate2_target, 
+                    Target = activate2Target, 
                     DelayBefore = null, 
                     DelayMS = null, 
                     ContinueOnError = null, 

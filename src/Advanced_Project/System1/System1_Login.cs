@@ -88,36 +88,36 @@ namespace Advanced_Project.System1
         /// Single left click with no modifiers; together with SimulateClick on the submit button,
         /// the click is sent to the element instead of moving the real mouse.
         /// </summary>
-        private InArgument<UiPath.Core.ClickType> click_ClickType_21 = new InArgument<UiPath.Core.ClickType>() { Expression = new Literal<UiPath.Core.ClickType>() { Value = UiPath.Core.ClickType.CLICK_SINGLE, DisplayName = "Literal<ClickType>" } };
+        private InArgument<UiPath.Core.ClickType> click_ClickType = new InArgument<UiPath.Core.ClickType>() { Expression = new Literal<UiPath.Core.ClickType>() { Value = UiPath.Core.ClickType.CLICK_SINGLE, DisplayName = "Literal<ClickType>" } };
 
-        private InArgument<UiPath.Core.MouseButton> click_MouseButton_21 = new InArgument<UiPath.Core.MouseButton>() { Expression = new Literal<UiPath.Core.MouseButton>() { Value = UiPath.Core.MouseButton.BTN_LEFT, DisplayName = "Literal<MouseButton>" } };
+        private InArgument<UiPath.Core.MouseButton> click_MouseButton = new InArgument<UiPath.Core.MouseButton>() { Expression = new Literal<UiPath.Core.MouseButton>() { Value = UiPath.Core.MouseButton.BTN_LEFT, DisplayName = "Literal<MouseButton>" } };
 
-        private InArgument<UiPath.Core.Activities.KeyModifiers> click_KeyModifiers_21 = new InArgument<UiPath.Core.Activities.KeyModifiers>() { Expression = new Literal<UiPath.Core.Activities.KeyModifiers>() { Value = UiPath.Core.Activities.KeyModifiers.None, DisplayName = "Literal<KeyModifiers>" } };
+        private InArgument<UiPath.Core.Activities.KeyModifiers> click_KeyModifiers = new InArgument<UiPath.Core.Activities.KeyModifiers>() { Expression = new Literal<UiPath.Core.Activities.KeyModifiers>() { Value = UiPath.Core.Activities.KeyModifiers.None, DisplayName = "Literal<KeyModifiers>" } };
 
         /// <summary>
         /// Bound by name to the LoginSuccessful variable declared in the "Do" sequence, so renaming
         /// that variable means changing this text and the "not LoginSuccessful" condition as well.
         /// </summary>
-        private Microsoft.VisualBasic.Activities.VisualBasicReference<bool> CSharpReference_UiElementExists_2_Exists_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<bool>() { ExpressionText = "LoginSuccessful", Result = null, DisplayName = "VisualBasicReference<Boolean>" };
+        private Microsoft.VisualBasic.Activities.VisualBasicReference<bool> VisualBasicReference_UiElementExists_2_Exists_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<bool>() { ExpressionText = "LoginSuccessful", Result = null, DisplayName = "VisualBasicReference<Boolean>" };
 
         /// <summary>
         /// Bound by name to the isSiteExists variable in the "Do" sequence; renaming the variable
         /// means changing this text and the "not isSiteExists" condition together.
         /// </summary>
-        private Microsoft.VisualBasic.Activities.VisualBasicReference<bool> CSharpReference_UiElementExists_1_Exists_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<bool>() { ExpressionText = "isSiteExists", Result = null, DisplayName = "VisualBasicReference<Boolean>" };
+        private Microsoft.VisualBasic.Activities.VisualBasicReference<bool> VisualBasicReference_UiElementExists_1_Exists_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<bool>() { ExpressionText = "isSiteExists", Result = null, DisplayName = "VisualBasicReference<Boolean>" };
 
         /// <summary>
         /// Output of Get Credential, written into the username variable of the outer sequence. The
         /// browser body reads that variable later, so it must stay declared at the outer level,
         /// outside Open Browser.
         /// </summary>
-        private Microsoft.VisualBasic.Activities.VisualBasicReference<string> CSharpReference_GetRobotCredential_2_Username_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<string>() { ExpressionText = "username", Result = null, DisplayName = "VisualBasicReference<String>" };
+        private Microsoft.VisualBasic.Activities.VisualBasicReference<string> VisualBasicReference_GetRobotCredential_2_Username_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<string>() { ExpressionText = "username", Result = null, DisplayName = "VisualBasicReference<String>" };
 
         /// <summary>
         /// Carries the password as a SecureString into the outer variable; it is only consumed by
         /// Type Secure Text, so it never passes through an ordinary string.
         /// </summary>
-        private Microsoft.VisualBasic.Activities.VisualBasicReference<System.Security.SecureString> CSharpReference_GetRobotCredential_2_Password_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<System.Security.SecureString>() { ExpressionText = "password", Result = null, DisplayName = "VisualBasicReference<SecureString>" };
+        private Microsoft.VisualBasic.Activities.VisualBasicReference<System.Security.SecureString> VisualBasicReference_GetRobotCredential_2_Password_1 = new Microsoft.VisualBasic.Activities.VisualBasicReference<System.Security.SecureString>() { ExpressionText = "password", Result = null, DisplayName = "VisualBasicReference<SecureString>" };
 
         /// <summary>
         /// Builds the activity tree that runs in this order: read credential, open Edge at
@@ -131,7 +131,7 @@ namespace Advanced_Project.System1
         {
             IdRefDictionary = new Dictionary<object, string>();
             // The tree is rebuilt on every call, so IdRefDictionary is replaced first; Init adds
-            // each node, and a shared dictionary would collide on the ids of the previous tree.
+            // each node, and a shared dictionary would keep the entries of the previous tree.
             return (Sequence)Init(new Sequence
             {
               Variables = {
@@ -145,9 +145,9 @@ namespace Advanced_Project.System1
                   CacheStrategy = UiPath.Core.Activities.CacheStrategyEnum.None,
                   DisplayName = "Get Credential",
                   FolderPath = new InArgument<string>() { Expression = new Literal<string>() { Value = "robot.user@mail.example's workspace", DisplayName = "Literal<String>" } },
-                  Password = CSharpReference_GetRobotCredential_2_Password_1,
+                  Password = VisualBasicReference_GetRobotCredential_2_Password_1,
                   TimeoutMS = null,
-                  Username = CSharpReference_GetRobotCredential_2_Username_1,
+                  Username = VisualBasicReference_GetRobotCredential_2_Username_1,
                 }, "GetRobotCredential_2"),
                 (Activity)Init(new UiPath.Core.Activities.OpenBrowser()
                 {
@@ -167,7 +167,7 @@ namespace Advanced_Project.System1
                         (Activity)Init(new UiPath.Core.Activities.UiElementExists()
                         {
                           DisplayName = "Element Exists 'A  /'",
-                          Exists = CSharpReference_UiElementExists_1_Exists_1,
+                          Exists = VisualBasicReference_UiElementExists_1_Exists_1,
                           ContinueOnError = null,
                           Target = new UiPath.Core.Activities.Target()
                           {
@@ -249,7 +249,7 @@ namespace Advanced_Project.System1
                         (Activity)Init(new UiPath.Core.Activities.Click()
                         {
                           AlterIfDisabled = null,
-                          ClickType = click_ClickType_21,
+                          ClickType = click_ClickType,
                           CursorPosition = new UiPath.Core.Activities.CursorPosition()
                           {
                             OffsetX = new InArgument<int>(),
@@ -259,8 +259,8 @@ namespace Advanced_Project.System1
                           DelayBefore = null,
                           DelayMS = null,
                           DisplayName = "Click 'BUTTON'",
-                          KeyModifiers = click_KeyModifiers_21,
-                          MouseButton = click_MouseButton_21,
+                          KeyModifiers = click_KeyModifiers,
+                          MouseButton = click_MouseButton,
                           SendWindowMessages = null,
                           SimulateClick = new InArgument<bool>() { Expression = new Literal<bool>() { Value = true, DisplayName = "Literal<Boolean>" } },
                           CursorMotionType = null,
@@ -278,7 +278,7 @@ namespace Advanced_Project.System1
                         (Activity)Init(new UiPath.Core.Activities.UiElementExists()
                         {
                           DisplayName = "Element Exists 'Dashboard'",
-                          Exists = CSharpReference_UiElementExists_2_Exists_1,
+                          Exists = VisualBasicReference_UiElementExists_2_Exists_1,
                           ContinueOnError = null,
                           Target = new UiPath.Core.Activities.Target()
                           {

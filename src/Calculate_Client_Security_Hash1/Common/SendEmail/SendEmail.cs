@@ -114,18 +114,17 @@ namespace Calculate_Client_Security_Hash1.Common
             // built. Each build therefore starts from the same entries instead of piling onto the
             // last build's, where a repeated node would make Add throw.
             this.IdRefDictionary = new System.Collections.Generic.Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            // These strings are expression text that is resolved by name when the workflow runs,
-            // not compile-time references. If in_MailTo, in_MailSubject or in_MailBody is renamed,
-            // the matching string must change too, or the build still succeeds and the failure
-            // appears only at run time.
-            string arg1 = "in_MailTo";
-            string arg2 = "in_MailSubject";
-            string arg3 = "in_MailBody";
-            string arg4 = "Send Outlook Mail Message";
-            string arg5 = "SendMail";
-            // Init records each node under its ID string. The IDs "Sequence_1" and
-            // "SendOutlookMail_1" must stay unique within one build, because a second Add of the
-            // same node throws.
+            // The first three strings are expression text that is resolved by name when the
+            // workflow runs, not compile-time references. If in_MailTo, in_MailSubject or
+            // in_MailBody is renamed, the matching string must change too, or the build still
+            // succeeds and the failure appears only at run time.
+            string mailToText = "in_MailTo";
+            string mailSubjectText = "in_MailSubject";
+            string mailBodyText = "in_MailBody";
+            string sendMailDisplayName = "Send Outlook Mail Message";
+            string sequenceDisplayName = "SendMail";
+            // Init records each node under its ID string ("Sequence_1", "SendOutlookMail_1"); a
+            // second Add of the same node throws.
             return (System.Activities.Statements.Sequence)Init(new System.Activities.Statements.Sequence
             {
                 Activities =
@@ -134,11 +133,11 @@ namespace Calculate_Client_Security_Hash1.Common
                     {
                         Attachments = null,
                         ContinueOnError = null,
-                        To = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(arg1)),
+                        To = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(mailToText)),
                         Cc = null,
                         Bcc = null,
-                        Subject = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(arg2)),
-                        Body = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(arg3)),
+                        Subject = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(mailSubjectText)),
+                        Body = new System.Activities.InArgument<string>((System.Activities.Activity<string>)new Microsoft.VisualBasic.Activities.VisualBasicValue<string>(mailBodyText)),
                         IsBodyHtml = true,
                         TimeoutMS = null,
                         Account = null,
@@ -150,10 +149,10 @@ namespace Calculate_Client_Security_Hash1.Common
                         ReplyTo = null,
                         Importance = UiPath.Mail.MailImportance.Normal,
                         Sensitivity = UiPath.Mail.MailSensitivity.Normal,
-                        DisplayName = arg4
+                        DisplayName = sendMailDisplayName
                     }, "SendOutlookMail_1")
                 },
-                DisplayName = arg5
+                DisplayName = sequenceDisplayName
             }, "Sequence_1");
         }
 

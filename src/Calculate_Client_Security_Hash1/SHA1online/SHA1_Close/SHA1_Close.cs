@@ -90,8 +90,8 @@ namespace Calculate_Client_Security_Hash1.SHA1online
             // title. If the page title differs from 'SHA1 online', the attach finds nothing and
             // the close never runs.
             string browserSelector = @"<html app='msedge.exe' title='SHA1 online' />";
-            string textExpressionDisplayName_IdRef_1 = "Literal<String>";
-            string textExpressionDisplayName_IdRef_2 = "Literal<BrowserType>";
+            string literalStringDisplayName = "Literal<String>";
+            string literalBrowserTypeDisplayName = "Literal<BrowserType>";
             var contextTarget = new global::System.Activities.DelegateInArgument<object>
             {
                 Name = "ContextTarget"
@@ -133,7 +133,7 @@ namespace Calculate_Client_Security_Hash1.SHA1online
                             {
                                 Value = browserSelector,
                                 Result = default(global::System.Activities.OutArgument<string>),
-                                DisplayName = textExpressionDisplayName_IdRef_1
+                                DisplayName = literalStringDisplayName
                             },
                             EvaluationOrder = -1
                         },
@@ -141,12 +141,11 @@ namespace Calculate_Client_Security_Hash1.SHA1online
                         {
                             Expression = new global::System.Activities.Expressions.Literal<global::UiPath.Core.BrowserType>
                             {
-                                // The browser type is stored as a raw enum value cast from an
-                                // integer and must stay consistent with the app named in the
-                                // selector.
-                                Value = (global::UiPath.Core.BrowserType)6,
+                                // The browser type must stay consistent with the app named in
+                                // the selector.
+                                Value = global::UiPath.Core.BrowserType.Edge,
                                 Result = default(global::System.Activities.OutArgument<global::UiPath.Core.BrowserType>),
-                                DisplayName = textExpressionDisplayName_IdRef_2
+                                DisplayName = literalBrowserTypeDisplayName
                             },
                             EvaluationOrder = -1
                         },

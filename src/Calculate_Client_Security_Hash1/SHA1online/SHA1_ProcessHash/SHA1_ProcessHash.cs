@@ -164,7 +164,7 @@ new Sequence
       Selector = null,
       BrowserType = new Literal<BrowserType>
       {
-        Value = (BrowserType)6,
+        Value = BrowserType.Edge,
         DisplayName = "Literal<BrowserType>"
       },
       SearchScope = null,

@@ -67,15 +67,15 @@ namespace Calculate_Client_Security_Hash1.System1
         private System.Activities.Activity GetImplementation()
         {
             this.IdRefDictionary = new System.Collections.Generic.Dictionary<object, string>(this.ConstructorIdRefDictionary);
-            System.Activities.Variable<string> variable_7dec3dbd_246f_4bd9_9996_eae6b1806cb7 = new System.Activities.Variable<string>()
+            System.Activities.Variable<string> emailVariable = new System.Activities.Variable<string>()
             {
                 Name = "email"
             };
-            System.Activities.Variable<System.Security.SecureString> variable_5ed32a39_9a0b_4a66_b7c2_ed84e7a755fc = new System.Activities.Variable<System.Security.SecureString>()
+            System.Activities.Variable<System.Security.SecureString> passwordVariable = new System.Activities.Variable<System.Security.SecureString>()
             {
                 Name = "password"
             };
-            System.Activities.ActivityAction<object> activityAction_fa7f3a9e_aa2d_4ce1_8fea_19ca465cc7f4 = new System.Activities.ActivityAction<object>
+            System.Activities.ActivityAction<object> openBrowserBody = new System.Activities.ActivityAction<object>
             {
                 Argument = new System.Activities.DelegateInArgument<object>()
                 {
@@ -83,15 +83,15 @@ namespace Calculate_Client_Security_Hash1.System1
                 },
                 DisplayName = "ActivityAction`1"
             };
-            System.Activities.Variable<bool> variable_7cb8b17f_7f0b_42a1_88fa_6f45eef10d6b = new System.Activities.Variable<bool>()
+            System.Activities.Variable<bool> isSiteExistsVariable = new System.Activities.Variable<bool>()
             {
                 Name = "isSiteExists"
             };
-            System.Activities.Variable<bool> variable_b3336f48_aae3_4d71_a9a4_6770b34ef5df = new System.Activities.Variable<bool>()
+            System.Activities.Variable<bool> loginSuccessfulVariable = new System.Activities.Variable<bool>()
             {
                 Name = "LoginSuccessful"
             };
-            System.Activities.ActivityAction<object> activityAction_959de77e_89b3_4f27_887a_5fa5918f4df7 = new System.Activities.ActivityAction<object>
+            System.Activities.ActivityAction<object> activeWindowBody = new System.Activities.ActivityAction<object>
             {
                 Argument = new System.Activities.DelegateInArgument<object>()
                 {
@@ -112,7 +112,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 },
                 DisplayName = "ActivityAction`1"
             };
-            UiPath.Core.Activities.Target target_338c9db1_88ba_483d_ad10_8dd6a53a8eef = new UiPath.Core.Activities.Target
+            UiPath.Core.Activities.Target siteLinkTarget = new UiPath.Core.Activities.Target
             {
                 Selector = new System.Activities.InArgument<string>()
                 {Expression = new System.Activities.Expressions.Literal<string>()
@@ -125,7 +125,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 InformativeScreenshot = "38677031752d231a9e5a87d4a889c184",
             Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom("cff46a1e-a78a-4de8-96ed-d3de1fada378"),
             };
-            UiPath.Core.Activities.Target target_e1b28c8f_ea6d_40c2_80c4_833bf10a62a6 = new UiPath.Core.Activities.Target
+            UiPath.Core.Activities.Target emailInputTarget = new UiPath.Core.Activities.Target
             {
                 Selector = new System.Activities.InArgument<string>()
                 {Expression = new System.Activities.Expressions.Literal<string>()
@@ -138,7 +138,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 InformativeScreenshot = "2fbe9873a2419c825ea086393e1bba82",
             Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom("ea82eca6-f8ac-4893-9695-410affba1191"),
             };
-            UiPath.Core.Activities.Target target_957ece8b_fd77_421c_bbbf_7c78d0afe9ec = new UiPath.Core.Activities.Target
+            UiPath.Core.Activities.Target passwordInputTarget = new UiPath.Core.Activities.Target
             {
                 Selector = new System.Activities.InArgument<string>()
                 {Expression = new System.Activities.Expressions.Literal<string>()
@@ -151,7 +151,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 InformativeScreenshot = "6dd764823b659a5e66b46bdd3437a079",
             Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom("7384079f-a954-40cb-9afa-78ebe822997f"),
             };
-            UiPath.Core.Activities.Target target_2ddb5709_2f58_4d6e_9eeb_da861a10a837 = new UiPath.Core.Activities.Target
+            UiPath.Core.Activities.Target submitButtonTarget = new UiPath.Core.Activities.Target
             {
                 Selector = new System.Activities.InArgument<string>()
                 {Expression = new System.Activities.Expressions.Literal<string>()
@@ -164,7 +164,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 InformativeScreenshot = "d2f461a2f11ebdcc9a17b813875bd518",
             Id = (System.Guid)System.ComponentModel.TypeDescriptor.GetConverter(typeof(System.Guid)).ConvertFrom("98f72744-8749-459f-99ac-981efbef2090"),
             };
-            UiPath.Core.Activities.Target target_275cfa03_d389_4425_b6a2_030cb854b489 = new UiPath.Core.Activities.Target
+            UiPath.Core.Activities.Target dashboardHeadingTarget = new UiPath.Core.Activities.Target
             {
                 Selector = new System.Activities.InArgument<string>()
                 {Expression = new System.Activities.Expressions.Literal<string>()
@@ -181,8 +181,8 @@ namespace Calculate_Client_Security_Hash1.System1
             {
                 Variables =
                 {
-                    variable_7dec3dbd_246f_4bd9_9996_eae6b1806cb7,
-                    variable_5ed32a39_9a0b_4a66_b7c2_ed84e7a755fc
+                    emailVariable,
+                    passwordVariable
                 },
                 Activities =
                 {
@@ -216,7 +216,7 @@ namespace Calculate_Client_Security_Hash1.System1
                         Hidden = null,
                         Reference = null,
                         ContentHash = null,
-                        Body = activityAction_fa7f3a9e_aa2d_4ce1_8fea_19ca465cc7f4,
+                        Body = openBrowserBody,
                         InformativeScreenshot = null,
                         ContinueOnError = null,
                         DisplayName = "Open Browser",
@@ -231,18 +231,18 @@ namespace Calculate_Client_Security_Hash1.System1
                 DisplayName = "System1_Login",
             };
 
-            activityAction_fa7f3a9e_aa2d_4ce1_8fea_19ca465cc7f4.Handler = new System.Activities.Statements.Sequence
+            openBrowserBody.Handler = new System.Activities.Statements.Sequence
                          {
                          Variables =
                          {
-                            variable_7cb8b17f_7f0b_42a1_88fa_6f45eef10d6b,
-                            variable_b3336f48_aae3_4d71_a9a4_6770b34ef5df
+                            isSiteExistsVariable,
+                            loginSuccessfulVariable
                          },
                          Activities =
                          {
                             new UiPath.Core.Activities.GetActiveWindow
                             {
-                                Body = activityAction_959de77e_89b3_4f27_887a_5fa5918f4df7,
+                                Body = activeWindowBody,
                                 ApplicationWindow = null,
                                 InformativeScreenshot = null,
                                 ContinueOnError = null,
@@ -251,7 +251,7 @@ namespace Calculate_Client_Security_Hash1.System1
                             new UiPath.Core.Activities.UiElementExists
                             {
                                 Exists = new System.Activities.OutArgument<System.Boolean>() { Expression = new Microsoft.VisualBasic.Activities.VisualBasicReference<System.Boolean>("isSiteExists") },
-                                Target = target_338c9db1_88ba_483d_ad10_8dd6a53a8eef,
+                                Target = siteLinkTarget,
                                 ContinueOnError = null,
                                 DisplayName = "Element Exists 'A  /'",
                                 Result = null,
@@ -290,7 +290,7 @@ namespace Calculate_Client_Security_Hash1.System1
                                 DelayBefore = null,
                                 DelayBetweenKeys = null,
                                 ClickBeforeTyping = null,
-                                Target = target_e1b28c8f_ea6d_40c2_80c4_833bf10a62a6,
+                                Target = emailInputTarget,
                                 ContinueOnError = null,
                                 DisplayName = "Type Into 'INPUT  email'",
                             },
@@ -307,7 +307,7 @@ namespace Calculate_Client_Security_Hash1.System1
                                 DelayBefore = null,
                                 DelayBetweenKeys = null,
                                 ClickBeforeTyping = null,
-                                Target = target_957ece8b_fd77_421c_bbbf_7c78d0afe9ec,
+                                Target = passwordInputTarget,
                                 ContinueOnError = null,
                                 DisplayName = "Type Secure Text 'INPUT  password'",
                             },
@@ -329,14 +329,14 @@ namespace Calculate_Client_Security_Hash1.System1
                                 DelayBefore = null,
                                 AlterIfDisabled = null,
                                 UnblockInput = null,
-                                Target = target_2ddb5709_2f58_4d6e_9eeb_da861a10a837,
+                                Target = submitButtonTarget,
                                 ContinueOnError = null,
                                 DisplayName = "Click 'BUTTON'",
                             },
                             new UiPath.Core.Activities.UiElementExists
                             {
                                 Exists = new System.Activities.OutArgument<System.Boolean>() { Expression = new Microsoft.VisualBasic.Activities.VisualBasicReference<System.Boolean>("LoginSuccessful") },
-                                Target = target_275cfa03_d389_4425_b6a2_030cb854b489,
+                                Target = dashboardHeadingTarget,
                                 ContinueOnError = null,
                                 DisplayName = "Element Exists 'Dashboard'",
                                 Result = null,

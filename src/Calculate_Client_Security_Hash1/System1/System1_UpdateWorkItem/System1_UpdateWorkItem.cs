@@ -36,8 +36,7 @@ namespace Calculate_Client_Security_Hash1.System1
 
         /// <summary>
         /// This is in/out because the attach scope reads it as the browser to attach to and also
-        /// writes the attached browser back through UiBrowser. A caller passing null gets the
-        /// scope's own lookup by selector, and the variable is filled on return.
+        /// writes the attached browser back through UiBrowser.
         /// </summary>
         [System.ComponentModel.CategoryAttribute("Input/Output")]
         public System.Activities.InOutArgument<UiPath.Core.Browser> io_AcmeBrowser { get; set; }
@@ -178,7 +177,7 @@ namespace Calculate_Client_Security_Hash1.System1
             }, "LogMessage_1");
             // The scope both reads and writes io_AcmeBrowser. Every UI step below runs inside it,
             // so they act on that browser's window.
-            var sequence_1 = (UiPath.Core.Activities.BrowserScope)Init(new UiPath.Core.Activities.BrowserScope {
+            var browserScope = (UiPath.Core.Activities.BrowserScope)Init(new UiPath.Core.Activities.BrowserScope {
               Selector = null,
               BrowserType = new InArgument<UiPath.Core.BrowserType>
               {
@@ -200,7 +199,7 @@ namespace Calculate_Client_Security_Hash1.System1
                 EvaluationOrder = -1
               },
               SearchScope = null,
-              Browser = new InArgument<Browser>((Microsoft.VisualBasic.Activities.VisualBasicValue<Browser>)(new Microsoft.VisualBasic.Activities.VisualBasicValue<UiPath.Core.Browser>("io_AcmeBrowser"))),
+              Browser = new InArgument<Browser>(new Microsoft.VisualBasic.Activities.VisualBasicValue<UiPath.Core.Browser>("io_AcmeBrowser")),
               Reference = null,
               TimeoutMS = null,
               ContentHash = null,
@@ -591,14 +590,14 @@ namespace Calculate_Client_Security_Hash1.System1
               ContinueOnError = null,
               DisplayName = "Attach Browser 'msedge.exe ACME System 1'"
             }, "BrowserScope_1");
-            // Order matters here. The first log marks the start, sequence_1 does all the UI work,
-            // and the last log marks success. A failure inside sequence_1 ends the run before the
-            // closing log.
-            var sequence_2 = (System.Activities.Statements.Sequence)Init(new System.Activities.Statements.Sequence {
+            // Order matters here. The first log marks the start, browserScope does all the UI work,
+            // and the last log marks success. A failure inside browserScope ends the run before the
+            // closing log. Each call returns a freshly built tree. Nothing is cached between calls.
+            return (System.Activities.Statements.Sequence)Init(new System.Activities.Statements.Sequence {
               Activities =
               {
                 logMessage_1,
-                sequence_1,
+                browserScope,
                 (System.Activities.Activity)(Init(new UiPath.Core.Activities.LogMessage {
                   Message = new InArgument<object>((System.Activities.Activity<object>)(new Microsoft.VisualBasic.Activities.VisualBasicValue<object>("\"System1_UpdateWorkItem yapıldı.\""))),
                   Level = new InArgument<UiPath.Core.Activities.LogLevel>((System.Activities.Activity<UiPath.Core.Activities.LogLevel>)(new Microsoft.VisualBasic.Activities.VisualBasicValue<UiPath.Core.Activities.LogLevel>("UiPath.Core.Activities.LogLevel.Info"))),
@@ -607,8 +606,6 @@ namespace Calculate_Client_Security_Hash1.System1
               },
               DisplayName = "System1_UpdateWorkItem"
             }, "Sequence_1");
-            // Each call returns a freshly built tree. Nothing is cached between calls.
-            return sequence_2;
         }
         /// <summary>
         /// This holds only nodes registered during construction, through InitFromConstructor. It
