@@ -528,7 +528,7 @@ Partial Public Class Main_Expressions
         End Function
 
         Friend Function __Expr21GetTree() As Global.System.Linq.Expressions.Expression
-            ' A fixed text boxed as Object, the type the log message expression returns. It does
+            ' A fixed text typed as Object, the type the log message expression returns. It does
             ' not depend on any variable.
             Dim exprTree As Global.System.Linq.Expressions.Expression(Of Global.System.Func(Of Object)) = Function() CType("Process finished due to no more transaction data",Object)
             Return MyBase.RewriteExpressionTree(exprTree)

@@ -97,7 +97,7 @@ Partial Public Class Main_Expressions
             Main_Expressions_TypedDataContext5_ForReadOnly.expectedLocationsCount = 17
             ' Both name and exact type must match. A variable renamed or retyped in the workflow
             ' makes validation fail instead of binding the wrong slot.
-            If ((locationReferences(CInt((offset+16))).Name<>"Exception") OrElse (locationReferences(CInt((offset+16))).Type IsNot GetType(Global.System.Exception))) Then
+            If ((locationReferences(offset+16).Name<>"Exception") OrElse (locationReferences(offset+16).Type IsNot GetType(Global.System.Exception))) Then
                 Return false
             End If
             ' Passes false so the base reuses this offset instead of recomputing it from its own

@@ -241,7 +241,7 @@ Partial Public Class Main_Expressions
             Dim dataContext as Main_Expressions_TypedDataContext11_ForReadOnly = new Main_Expressions_TypedDataContext11_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr63Get
         ElseIf (expressionId = 64) Then
-            ' Expressions 64 to 66 use context 6 again after contexts 7 to 13. Grouping by number
+            ' Expressions 64 to 66 use context 6 again after contexts 7 to 11. Grouping by number
             ' does not mean grouping by context.
             Dim dataContext as Main_Expressions_TypedDataContext6_ForReadOnly = new Main_Expressions_TypedDataContext6_ForReadOnly(locations, true)
             Return dataContext.ValueType___Expr64Get

@@ -620,8 +620,8 @@ Partial Public Class Main_Expressions
         Private locationsOffset As Integer
         Private Shared expectedLocationsCount As Integer
         ''' <summary>
-        ''' These three are plain instance fields, not workflow locations. Each context instance
-        ''' starts them at 0, and writing them does not change any workflow variable.
+        ''' Cached copies of the workflow's Integer slots 5, 7 and 12: GetValueTypeValues fills them
+        ''' and SetValueTypeValues writes them back.
         ''' </summary>
         Protected TransactionNumber As Integer
         Protected RetryNumber As Integer
@@ -677,8 +677,7 @@ Partial Public Class Main_Expressions
 
         Protected Property Config As Dictionary(Of String, Object)
             Get
-                ' Config is read from slot 6. Slot 5 is not exposed by this class, so the index
-                ' must not be renumbered to close that gap.
+                ' Config is read from slot 6; slot 5 is TransactionNumber, held as a cached field.
                 Return CType(MyBase.GetVariableValue(6 + locationsOffset),Dictionary(Of String, Object))
             End Get
             Set
